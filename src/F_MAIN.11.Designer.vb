@@ -1,0 +1,54 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 업체별월별ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염입금결제현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 입금결제일보ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별생지현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별생산현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별색지현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별생산현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 품목별청구입금현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 추가레포트ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 배색ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 연폭미싱ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 터닝ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 생지개폭ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 물세팅ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 프리세팅ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 쇼핑ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 포염ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 봉침ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 개폭탈수ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 유연탈수ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 건조ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 텐타1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 튜브컴팩1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 오픈컴팩1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 덤블1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 증열ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 수세ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 텐타2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 오픈컴팩2ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 덤블2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선적ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선적ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 공정관리ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 송장관리ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+End Class

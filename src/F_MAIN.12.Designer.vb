@@ -1,0 +1,52 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 나염ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 기모ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 종합ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 수불관리수량ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 수불관리금액ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 전체커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 기모ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 종합ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 편직ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 기모ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 종합ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 기모커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선적커버지ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_ORDERS_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_FABRIC_PROD_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_FABRIC_OUTPUT_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_CHARGE_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_PAYMENT_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_RECEIVABLE_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_OVERALL_SBAMT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_ORD_CANCEL_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INPUT_RETURN_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INSERT_CARRY_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_PROD_DEFECTIVE_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_OUTPUT_CARRY_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_CHARGE_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_PAYMENT_KNITTING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_ORD_CANCEL_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INPUT_RETURN_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INSERT_CARRY_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_PROD_DEFECTIVE_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_OUTPUT_CARRY_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_CHARGE_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_PAYMENT_DYEING As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_ORD_CANCEL_PRINT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INPUT_RETURN_PRINT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_INSERT_CARRY_PRINT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_PROD_DEFECTIVE_PRINT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_OUTPUT_CARRY_PRINT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents M_DEPOSIT_CHARGE_PRINT As System.Windows.Forms.ToolStripMenuItem
+End Class

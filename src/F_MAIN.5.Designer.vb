@@ -1,0 +1,60 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents P_JOB_PROCESS As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mitFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mitFileExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mitWindow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mitWindowC As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mitWindowH As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mitWindowV As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents REPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENUREPORTUPLOAD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염가공ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 오더수주현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 생지입고현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 생지출고현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 배색지시현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 배색투입현황ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색생산현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 색지입고현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 색지출고현황ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 오더수주일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 생지입고일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 생지출고일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 업체별월별ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 배색투입일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 염색생산현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 가공생산현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 색지입고일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 일보ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 색지입고일보ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+End Class

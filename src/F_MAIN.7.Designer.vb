@@ -1,0 +1,50 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 업체별월별ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 색지투입일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 나염생산일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 중간가공생산일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 가공생산일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class F_MAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 영업팀별일별ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 반품색지입고일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 반품색지나염생산일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 반품색지출고일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 반품색지입고일보ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월별ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 반품색지출고일보ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별일별ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 업체별월별ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별일별ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 영업팀별월일별ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 견본일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 수주일보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BT접수현황ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+End Class
