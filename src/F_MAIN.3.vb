@@ -75,10 +75,9 @@ Partial Public Class F_MAIN
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only if it is attached in code. Comparing the
-    ''' sender lets one handler serve several menu items.
+    ''' Comparing the sender lets one handler serve several menu items.
     ''' </summary>
-    Private Sub mitFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mitFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mitFileExit.Click
         If sender.Equals(Me.mitFileExit) Then Call APP_EXIT(False)
     End Sub
 
@@ -86,7 +85,7 @@ Partial Public Class F_MAIN
     ''' A single handler for all three layout items. The sender picks Cascade, TileHorizontal or
     ''' TileVertical.
     ''' </summary>
-    Private Sub mitWindow_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mitWindow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mitWindowC.Click, mitWindowH.Click, mitWindowV.Click
         If sender.Equals(Me.mitWindowC) Then Me.LayoutMdi(MdiLayout.Cascade)
         If sender.Equals(Me.mitWindowH) Then Me.LayoutMdi(MdiLayout.TileHorizontal)
         If sender.Equals(Me.mitWindowV) Then Me.LayoutMdi(MdiLayout.TileVertical)

@@ -309,7 +309,8 @@ Module T_STYLE
                 strTEMP = strTEMP & " SELECT * FROM  #IMS_STYLE "
                 strTEMP = strTEMP & " WHERE STNO = @STNO "
                 strTEMP = strTEMP & " DROP TABLE #IMS_STYLE "
-            ElseIf FLAG01 = "ELSE" Then
+            Else
+                ' ELSE, and no flag at all: the dyeing and printing tables.
                 strTEMP = " SELECT DISTINCT ISNULL(K1331_STNO,'') AS STNO "
                 strTEMP = strTEMP & " INTO #IMS_STYLE  "
                 strTEMP = strTEMP & " FROM PFK1331 "

@@ -229,13 +229,13 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #Region "OBJECT EVENT"
 
 #Region "objGCODE"
-  Private Sub objGCODE_txtTextLostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub objGCODE_txtTextLostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles objGCODE.txtTextLostFocus
     Call KEY_COUNT_DEPT()
   End Sub
 #End Region
 
 #Region "objDEPT"
-  Private Sub objDEPT_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub objDEPT_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objDEPT.cboTextSelectedIndexChanged
     If objDEPT.cboText.SelectedIndex = 0 Then
       ' Resets the code only when needed, so an already-zero index is not set again.
       If objDEPT_CODE.cboText.SelectedIndex > 0 Then
@@ -254,7 +254,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #End Region
 
 #Region "objPART"
-  Private Sub objPART_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub objPART_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objPART.cboTextSelectedIndexChanged
     If objPART.cboText.SelectedIndex = 0 Then
       If objPART_CODE.cboText.SelectedIndex > 0 Then
         objPART_CODE.cboText.SelectedIndex = 0
@@ -268,7 +268,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #End Region
 
 #Region "objTEAM"
-  Private Sub objTEAM_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub objTEAM_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objTEAM.cboTextSelectedIndexChanged
     If objTEAM.cboText.SelectedIndex = 0 Then
       If objTEAM_CODE.cboText.SelectedIndex > 0 Then
         objTEAM_CODE.cboText.SelectedIndex = 0
@@ -280,7 +280,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #End Region
 
 #Region "objDEPT1"
-  Private Sub objDEPT1_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub objDEPT1_cboTextSelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles objDEPT1.cboTextSelectedIndexChanged
     If objDEPT1.cboText.SelectedIndex = 0 Then
       If objDEPT1_CODE.cboText.SelectedIndex > 0 Then
         objDEPT1_CODE.cboText.SelectedIndex = 0
@@ -295,7 +295,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #End Region
 
 #Region "cboDEPT1 : ActiveSheetChanged"
-  Private Sub cboDEPT1_ActiveSheetChanged(sender As Object, e As EventArgs)
+  Private Sub cboDEPT1_ActiveSheetChanged(sender As Object, e As EventArgs) Handles cboDEPT1.ActiveSheetChanged
 
     ' Only the sixth sheet (index 5) lets the user toggle the option. Every other sheet forces it
     ' checked and locks it.

@@ -11,7 +11,12 @@ Public Class P_REPORT_FORMAT
 #End Region
 
 #Region "로컬변수선언"
-    Private xREPORT_NAME As String = "" '파일명
+    Protected xREPORT_NAME As String = "" '파일명
+    ''' <summary>
+    ''' A report that inherits this form names its procedure here; empty, the procedure follows the
+    ''' sheet as below.
+    ''' </summary>
+    Protected xPROCEDURE As String = ""
     ''' <summary>
     ''' pROW is the first data row (0-based). Rows above it hold the header written by
     ''' LEFT_HEADER_SET (rows 0-4) and HEADER_SETTING (row 3, column 3). rHEIGHT is the height given
@@ -23,9 +28,9 @@ Public Class P_REPORT_FORMAT
     ''' <summary>
     ''' These fixed values are passed unchanged as the last three procedure arguments.
     ''' </summary>
-    Private xR_SEL As String = "GJ"
-    Private xSEL As String = "C"
-    Private xRGCD_CODE As String = "ALL"
+    Protected xR_SEL As String = "GJ"
+    Protected xSEL As String = "C"
+    Protected xRGCD_CODE As String = "ALL"
     Private title As String = "★" & "공정"
     Private dsT As DataTable
 #End Region
@@ -34,7 +39,7 @@ Public Class P_REPORT_FORMAT
     Private Sub P_REPORT_FORMAT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The same name picks the template file (plus ".xml") and the print settings row read in
         ' form_print_setting_VS1.
-        Me.xREPORT_NAME = "공정커버지" '파일명
+        If Me.xREPORT_NAME = "" Then Me.xREPORT_NAME = "공정커버지" '파일명
 
         Me.Text = Me.Text & Space(1) & "[" & Me.Name & "]"              'Text 변경(뒤)
         FORM_INIT()
@@ -262,6 +267,7 @@ Public Class P_REPORT_FORMAT
                 Case 7      '종합현황
                     xPROCEDURE_NAME = "USP_PRT_TOTAL_GONG"
             End Select
+            If Me.xPROCEDURE <> "" Then xPROCEDURE_NAME = Me.xPROCEDURE
 
             Me.Cursor = Cursors.WaitCursor
 

@@ -35,6 +35,7 @@ Namespace FarPoint.Win.Spread
     ' One cell: its value and its style.
     Friend Class CellData
         Public Value As Object
+        Public Tag As Object
         Public BackColor As Color = Color.Empty
         Public ForeColor As Color = Color.Empty
         Public Font As Font
@@ -96,6 +97,15 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(ByVal v As String)
                 SetAll(Sub(d) d.Value = v)
+            End Set
+        End Property
+
+        Public Property Tag As Object
+            Get
+                Return First.Tag
+            End Get
+            Set(ByVal v As Object)
+                SetAll(Sub(d) d.Tag = v)
             End Set
         End Property
 
@@ -296,6 +306,7 @@ Namespace FarPoint.Win.Spread
                 For c As Integer = 0 To columnCount - 1
                     Dim target As CellData = CellAt(toRow + r, toColumn + c)
                     target.Value = copies(k).Value
+                    target.Tag = copies(k).Tag
                     If Not dataOnly Then target.CopyStyle(copies(k))
                     k += 1
                 Next
@@ -309,7 +320,12 @@ Namespace FarPoint.Win.Spread
             Dim lastColumn As Integer = Math.Min(column + columnCount, Me.ColumnCount) - 1
             For r As Integer = row To lastRow
                 For c As Integer = column To lastColumn
-                    If dataOnly Then Data(r)(c).Value = Nothing Else Data(r)(c) = New CellData()
+                    If dataOnly Then
+                        Data(r)(c).Value = Nothing
+                        Data(r)(c).Tag = Nothing
+                    Else
+                        Data(r)(c) = New CellData()
+                    End If
                 Next
             Next
             If Not dataOnly Then Spans.RemoveAll(Function(s) s.Y >= row AndAlso s.Y <= lastRow AndAlso s.X >= column AndAlso s.X <= lastColumn)

@@ -196,10 +196,32 @@ Public Class Engine
             If target < 0 OrElse target >= proc.Names.Count Then Throw New Exception("Procedure " & key & " has too many arguments specified.")
             vars(proc.Names(target)) = ConvertTo(values(i), proc.Types(target))
         Next
-        For Each statement As List(Of Token) In SplitStatements(proc.Body)
-            RunStatement(session, statement, vars, sink)
-        Next
+        ' Temporary tables a procedure creates are dropped when it ends, as on SQL Server.
+        Dim before As List(Of String) = TempTables(session)
+        Try
+            For Each statement As List(Of Token) In SplitStatements(proc.Body)
+                RunStatement(session, statement, vars, sink)
+            Next
+        Finally
+            For Each table As String In TempTables(session).Except(before)
+                Using drop As New SqliteCommand("DROP TABLE temp." & Quote(table), session.Connection)
+                    drop.ExecuteNonQuery()
+                End Using
+            Next
+        End Try
         Return True
+    End Function
+
+    Private Shared Function TempTables(ByVal session As SessionContext) As List(Of String)
+        Dim names As New List(Of String)
+        Using cmd As New SqliteCommand("SELECT name FROM sqlite_temp_master WHERE type = 'table'", session.Connection)
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                While reader.Read()
+                    names.Add(reader.GetString(0))
+                End While
+            End Using
+        End Using
+        Return names
     End Function
 
     ' A value bound to a numeric parameter becomes a number ('' becomes 0), as SQL Server converts it.
@@ -393,6 +415,9 @@ Public Class Engine
                         sb.Append("IFNULL")
                     ElseIf t.IsWord("LEN") Then
                         sb.Append("LENGTH")
+                    ElseIf t.IsWord("GETDATE") AndAlso k + 2 < tokens.Count AndAlso tokens(k + 2).Text = ")" Then
+                        sb.Append("datetime('now', 'localtime')")
+                        k += 2
                     ElseIf t.IsWord("CLUSTERED", "NONCLUSTERED") Then
                     Else
                         sb.Append(t.Text)

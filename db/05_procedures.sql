@@ -1,0 +1,87 @@
+-- The other procedures: the customer's divisions, parts and teams for the condition lists, the
+-- debit note and the customer colour fabric output report.
+
+-- Divisions (사업본부), parts (사업부) and teams (팀) serving a customer; the callers pass further
+-- empty values after the ones these read.
+CREATE PROCEDURE SP_HLPTSL154A_SEARCH_1_NEW @GCODE VARCHAR(6) = '', @X2 VARCHAR(10) = '', @X3 VARCHAR(10) = '', @X4 VARCHAR(10) = '', @X5 VARCHAR(10) = '', @X6 VARCHAR(10) = '', @X7 VARCHAR(10) = '', @X8 VARCHAR(10) = '' AS
+SELECT DISTINCT DEPT_CODE, DEPT_NAME FROM T_DEPT
+WHERE GCODE = @GCODE
+ORDER BY DEPT_CODE
+GO
+
+CREATE PROCEDURE SP_HLPTSL155A_SEARCH_1_NEW @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @X3 VARCHAR(10) = '', @X4 VARCHAR(10) = '', @X5 VARCHAR(10) = '', @X6 VARCHAR(10) = '', @X7 VARCHAR(10) = '', @X8 VARCHAR(10) = '' AS
+SELECT DISTINCT PART_CODE, PART_NAME FROM T_DEPT
+WHERE GCODE = @GCODE AND DEPT_CODE = @DEPT
+ORDER BY PART_CODE
+GO
+
+CREATE PROCEDURE SP_HLPTSL157A_SEARCH_1_NEW @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @PART VARCHAR(10) = '', @X4 VARCHAR(10) = '', @X5 VARCHAR(10) = '', @X6 VARCHAR(10) = '', @X7 VARCHAR(10) = '', @X8 VARCHAR(10) = '' AS
+SELECT DISTINCT TEAM_CODE, TEAM_NAME FROM T_DEPT
+WHERE GCODE = @GCODE AND DEPT_CODE = @DEPT AND PART_CODE = @PART
+ORDER BY TEAM_CODE
+GO
+
+-- DEBIT NOTE: a customer's charges of one month (yyyyMM) by buyer, style, item and colour, with
+-- the unit price (amount / weight) and the VAT (10 %). GUBUN: 1 dyeing, 2 dyeing finishing,
+-- 3 printing, 4 printing finishing. Work type and job work/export are codes ('' for all); the
+-- process is a process code, or 전체 for all.
+CREATE PROCEDURE USP_PFP94211_SEARCH_1_NEW @YYYYMM VARCHAR(6) = '', @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @PART VARCHAR(10) = '', @TEAM VARCHAR(10) = '', @STNO NVARCHAR(30) = '', @GUBUN INT = 1, @BSEL VARCHAR(1) = '', @SJGU VARCHAR(1) = '', @RGCD VARCHAR(20) = '' AS
+SELECT ISNULL(B.BNAME, '') AS BUYER, M.STNO, ISNULL(F.K7111_FNAME, '') AS FNAME, ISNULL(M.CNAME, '') AS CNAME,
+       SUM(M.WGT) AS GWGT,
+       CASE WHEN SUM(M.WGT) = 0 THEN 0 ELSE ROUND(SUM(M.AMT) / SUM(M.WGT), 2) END AS OPRI,
+       SUM(M.AMT) AS GAMT, ROUND(SUM(M.AMT) * 0.1, 0) AS CVAT, M.GJCODE AS RGCD
+FROM T_MOVE M
+LEFT OUTER JOIN T_ORDER O ON O.STNO = M.STNO
+LEFT OUTER JOIN T_BUYER B ON B.BUYER = O.BUYER
+LEFT OUTER JOIN PFK7111 F ON F.K7111_FCODE = M.FCODE
+LEFT OUTER JOIN T_DEPT T ON T.TEAM_CODE = M.TEAM_CODE
+WHERE M.KIND = CASE WHEN @GUBUN IN (2, 4) THEN 'CHARGE_FINISH' ELSE 'CHARGE' END
+  AND M.GJGROUP = CASE WHEN @GUBUN IN (3, 4) THEN 'PRINT' ELSE 'DYEING' END
+  AND SUBSTRING(M.MDATE, 1, 6) = @YYYYMM
+  AND M.GCODE = @GCODE
+  AND (ISNULL(@DEPT, '') = '' OR T.DEPT_CODE = @DEPT)
+  AND (ISNULL(@PART, '') = '' OR T.PART_CODE = @PART)
+  AND (ISNULL(@TEAM, '') = '' OR T.TEAM_CODE = @TEAM)
+  AND (ISNULL(@STNO, '') = '' OR M.STNO = @STNO)
+  AND (ISNULL(@BSEL, '') = '' OR M.BSEL = @BSEL)
+  AND (ISNULL(@SJGU, '') = '' OR M.SJGU = @SJGU)
+  AND (ISNULL(@RGCD, '') IN ('', '전체') OR M.GJCODE = @RGCD)
+GROUP BY B.BNAME, M.STNO, F.K7111_FNAME, M.CNAME, M.GJCODE
+ORDER BY BUYER, M.STNO, FNAME, CNAME
+GO
+
+-- 업체별 색지 출고 현황: colour fabric output (COLOR_OUT) of the period by the key of the sheet
+-- (0 day, 1 month, 2 style, 3 item, 4 sales team, 5 customer). With @SEBU '1' each key has a
+-- row per style under it (SEL 1) and its subtotal (SEL 2); without, only the key rows (SEL 2);
+-- SEL 3 is the grand total. Customer, division/part/team and the sales division/department
+-- ('' for all) narrow the rows.
+CREATE PROCEDURE USP_PFP90007_SEARCH_1_NEW @SHEET INT = 0, @SEBU VARCHAR(1) = '1', @SDATE VARCHAR(8) = '', @EDATE VARCHAR(8) = '', @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @PART VARCHAR(10) = '', @TEAM VARCHAR(10) = '', @DEPT1 VARCHAR(4) = '', @DEPT2 VARCHAR(4) = '' AS
+SELECT CASE @SHEET WHEN 0 THEN M.MDATE WHEN 1 THEN SUBSTRING(M.MDATE, 1, 6) WHEN 2 THEN M.STNO
+                   WHEN 3 THEN ISNULL(F.K7111_FNAME, '') WHEN 4 THEN ISNULL(T.TEAM_NAME, '') ELSE ISNULL(C.K7101_GNAME, '') END AS KEY_NAME,
+       M.STNO, M.QTY, M.WGT, M.AMT, 1 AS ONE
+INTO #ROWS
+FROM T_MOVE M
+LEFT OUTER JOIN PFK7101 C ON C.K7101_GCODE = M.GCODE
+LEFT OUTER JOIN PFK7111 F ON F.K7111_FCODE = M.FCODE
+LEFT OUTER JOIN T_DEPT T ON T.TEAM_CODE = M.TEAM_CODE
+LEFT OUTER JOIN JWDB_VIET.DBO.BUSEO2 B2 ON B2.DEPT2 = T.DEPT2
+WHERE M.KIND = 'COLOR_OUT'
+  AND M.MDATE BETWEEN @SDATE AND @EDATE
+  AND (ISNULL(@GCODE, '') = '' OR M.GCODE = @GCODE)
+  AND (ISNULL(@DEPT, '') = '' OR T.DEPT_CODE = @DEPT)
+  AND (ISNULL(@PART, '') = '' OR T.PART_CODE = @PART)
+  AND (ISNULL(@TEAM, '') = '' OR T.TEAM_CODE = @TEAM)
+  AND (ISNULL(@DEPT1, '') = '' OR B2.DEPT1 = @DEPT1)
+  AND (ISNULL(@DEPT2, '') = '' OR T.DEPT2 = @DEPT2)
+
+SELECT R.SEL, R.KEY_NAME, R.STNO, R.QTY, R.WGT, R.AMT
+FROM (SELECT '1' AS SEL, 1 AS S1, KEY_NAME AS S2, 0 AS S3, KEY_NAME, STNO, SUM(QTY) AS QTY, SUM(WGT) AS WGT, SUM(AMT) AS AMT
+      FROM #ROWS WHERE @SEBU = '1' GROUP BY KEY_NAME, STNO
+      UNION ALL
+      SELECT '2', 1, KEY_NAME, 1, KEY_NAME, '', SUM(QTY), SUM(WGT), SUM(AMT) FROM #ROWS GROUP BY KEY_NAME
+      UNION ALL
+      SELECT '3', 2, '', 0, '', '', SUM(QTY), SUM(WGT), SUM(AMT) FROM #ROWS GROUP BY ONE) R
+ORDER BY R.S1, R.S2, R.S3, R.STNO
+
+DROP TABLE #ROWS
+GO

@@ -1,0 +1,26 @@
+Imports System.Data.SqlClient
+
+''' <summary>The customer most recently found (PFK7101), as M_STYLE keeps the style.</summary>
+Module T_CUSTOMER
+    Public D_CUSTOMER As T_CUSTOMER_AREA
+    Public Structure T_CUSTOMER_AREA
+        Public GCODE As String
+        Public GNAME As String
+    End Structure
+
+    ''' <summary>True and D_CUSTOMER filled when the customer code exists among the active customers.</summary>
+    Public Function SEARCH_CUSTOMER(ByVal xSAJ As String, ByVal xGCODE As String) As Boolean
+        Dim command As New SqlCommand("SELECT * FROM PFK7101 WHERE K7101_XCHK = '1' AND K7101_GCODE = @GCODE", cn)
+        command.Parameters.AddWithValue("@GCODE", xGCODE)
+        Using dr As SqlDataReader = command.ExecuteReader()
+            If Not dr.Read() Then Return False
+            MOVE_CUSTOMER(dr)
+        End Using
+        Return True
+    End Function
+
+    Public Sub MOVE_CUSTOMER(ByVal drCUSTOMER As SqlDataReader)
+        D_CUSTOMER.GCODE = Trim(drCUSTOMER("K7101_GCODE"))
+        D_CUSTOMER.GNAME = Trim(drCUSTOMER("K7101_GNAME"))
+    End Sub
+End Module
