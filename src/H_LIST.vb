@@ -8,7 +8,7 @@ Public Class H_LIST
     Inherits Form
 
     Protected ReadOnly Pipe As C_Pipe
-    Protected WithEvents txtFind As New TextBox With {.Dock = DockStyle.Top}
+    Protected Friend WithEvents txtFind As New TextBox With {.Dock = DockStyle.Top}
     Protected WithEvents grdList As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
     Private ReadOnly listSQL As String
     Private ReadOnly listParameters As New Dictionary(Of String, Object)
@@ -61,7 +61,7 @@ Public Class H_LIST
         If e.KeyCode = Keys.Escape Then Close()
     End Sub
 
-    Private Sub Choose()
+    Friend Sub Choose()
         Pick(CType(grdList.CurrentRow.DataBoundItem, DataRowView))
         Close()
     End Sub

@@ -67,8 +67,10 @@ Namespace FarPoint.Win.Spread
             sheet = owner : row1 = r1 : col1 = c1 : row2 = r2 : col2 = c2
         End Sub
 
+        ' Reading past the sheet's end gives an empty cell; writing there grows the sheet.
         Private ReadOnly Property First As CellData
             Get
+                If row1 >= sheet.RowCount OrElse col1 >= sheet.ColumnCount Then Return New CellData()
                 Return sheet.CellAt(row1, col1)
             End Get
         End Property
@@ -344,7 +346,7 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Public Sub SetRowHeight(ByVal row As Integer, ByVal height As Integer)
-            CellAt(row, 0)
+            If row >= RowCount Then Return
             RowHeights(row) = height
             Changed()
         End Sub

@@ -308,10 +308,12 @@ Public Class TdsSession
         WriteDone(status Or &H10, table.Rows.Count, token)
     End Sub
 
-    Friend Sub WriteDone(ByVal status As Integer, ByVal count As Long, Optional ByVal token As Byte = &HFD)
+    ' curCmd tells SqlClient what the count is of: rows read (SELECT, &HC1) or rows changed (&HC5),
+    ' which ExecuteNonQuery adds up.
+    Friend Sub WriteDone(ByVal status As Integer, ByVal count As Long, Optional ByVal token As Byte = &HFD, Optional ByVal curCmd As Integer = &HC1)
         reply.WriteByte(token)
         WriteUShort(reply, status)
-        WriteUShort(reply, &HC1)
+        WriteUShort(reply, curCmd)
         reply.Write(BitConverter.GetBytes(count), 0, 8)
     End Sub
 
@@ -384,7 +386,7 @@ Public Class ResultSink
         If pending IsNot Nothing Then
             tds.WriteResult(pending, status, token)
         ElseIf pendingCount >= 0 Then
-            tds.WriteDone(status Or &H10, pendingCount, token)
+            tds.WriteDone(status Or &H10, pendingCount, token, &HC5)
         End If
         pending = Nothing
         pendingCount = -1
