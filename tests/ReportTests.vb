@@ -59,6 +59,28 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub EveryReportOfTheMenuFindsRowsForTheSampleStyle()
+        Dim main As F_MAIN = Ui.Shell()
+        Dim empty As New List(Of String)
+        For Each job As String() In Ui.MenuJobs()
+            Ui.Messages.Clear()
+            Ui.Run(Sub()
+                       Ui.FindItem(main.mnuMain.Items, job(0)).PerformClick()
+                       Dim report As P_REPORT_FORMAT = TryCast(main.MdiChildren.Single(), P_REPORT_FORMAT)
+                       If report IsNot Nothing Then
+                           report.objSTYLE.Data = "ST-1001"
+                           report.objDATE.SDATE = #11/1/2026#
+                           report.objDATE.EDATE = #12/31/2026#
+                           report.btnSearch.PerformClick()
+                           If report.vS1.ActiveSheet.RowCount <= 9 OrElse Ui.Messages.Count > 0 Then empty.Add(job(0) & " " & String.Join(" ", Ui.Messages))
+                       End If
+                       main.MdiChildren.Single().Close()
+                   End Sub)
+        Next
+        Assert.Empty(empty)
+    End Sub
+
+    <Fact>
     Public Sub ATeamMonthReportTotalsEachMonthAndTheYear()
         Dim report As P_REPORT_FORMAT = Search("영업팀별월ToolStripMenuItem", "ST-1001")
         Try

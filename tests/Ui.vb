@@ -62,6 +62,11 @@ Public Module Ui
         Return Enumerable.Range(first, sheet.RowCount - first).Select(Function(r) String.Join("|", Enumerable.Range(0, sheet.ColumnCount).Select(Function(c) sheet.Cells(r, c).Text))).ToArray()
     End Function
 
+    ''' <summary>The menu items that open a window: item, class, caption, Pub.GJCODE (data/menu.tsv).</summary>
+    Public Function MenuJobs() As String()()
+        Return IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "menu.tsv")).Skip(1).Select(Function(l) l.Split(ControlChars.Tab)).ToArray()
+    End Function
+
     Public Function FindItem(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripMenuItem
         For Each candidate As ToolStripItem In items
             Dim menu As ToolStripMenuItem = TryCast(candidate, ToolStripMenuItem)
