@@ -41,9 +41,11 @@ Public Class StyleTests
         Assert.True(T_STYLE.CHECK_STYLE("KN-3001", "", "COVER"))
         Assert.True(T_STYLE.CHECK_STYLE("KS-4001", "", "COVER"))
         Assert.False(T_STYLE.CHECK_STYLE("샘플", "", "COVER"))
-        ' ELSE takes the dyeing and printing tables only.
+        ' ELSE, and no flag (as the report forms check), take the dyeing and printing tables only.
         Assert.True(T_STYLE.CHECK_STYLE("PR-2002", "", "ELSE"))
         Assert.False(T_STYLE.CHECK_STYLE("KN-3001", "", "ELSE"))
+        Assert.True(T_STYLE.CHECK_STYLE("ST-1001", "", ""))
+        Assert.False(T_STYLE.CHECK_STYLE("KN-3001"))
     End Sub
 
     <Fact>
