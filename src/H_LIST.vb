@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' What the pick-lists share: the rows of a query, narrowed by the text typed above them; a
 ''' double click or Enter hands the chosen row to Pick, which fills the pipe, and closes.
@@ -11,7 +9,6 @@ Public Class H_LIST
     Protected Friend WithEvents txtFind As New TextBox With {.Dock = DockStyle.Top}
     Protected WithEvents grdList As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
     Private ReadOnly listSQL As String
-    Private ReadOnly listParameters As New Dictionary(Of String, Object)
 
     Public Sub New(ByVal xPIPE As C_Pipe, ByVal xCAPTION As String, ByVal xSQL As String)
         Pipe = xPIPE
@@ -23,26 +20,13 @@ Public Class H_LIST
         Controls.AddRange(New Control() {grdList, txtFind})
     End Sub
 
-    ''' <summary>Gives a value to a parameter of the list's query.</summary>
-    Protected Sub SetParameter(ByVal xNAME As String, ByVal xVALUE As Object)
-        listParameters(xNAME) = xVALUE
-    End Sub
-
     ''' <summary>Fills the pipe from the chosen row.</summary>
     Protected Overridable Sub Pick(ByVal row As DataRowView)
         Pipe.RetValue = CStr(row(0))
     End Sub
 
     Private Sub H_LIST_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim command As New SqlCommand(listSQL, cn)
-        For Each p As KeyValuePair(Of String, Object) In listParameters
-            command.Parameters.AddWithValue(p.Key, p.Value)
-        Next
-        Dim table As New DataTable
-        Using da As New SqlDataAdapter(command)
-            da.Fill(table)
-        End Using
-        grdList.DataSource = table.DefaultView
+        grdList.DataSource = SqlDS(listSQL, cn).Tables(0).DefaultView
     End Sub
 
     ' Keeps the rows whose columns contain the typed text.
