@@ -1,6 +1,7 @@
 Imports FarPoint.Win.Spread
 
 ''' <summary>The report windows with forms of their own: DEBIT NOTE, the colour fabric output report and the print settings.</summary>
+<Collection("Ui")>
 Public Class FormTests
 
 

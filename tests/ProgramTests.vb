@@ -1,4 +1,5 @@
 ''' <summary>The program's start, login, main menu and window menu, driven as a user would.</summary>
+<Collection("Ui")>
 Public Class ProgramTests
 
     <Fact>

@@ -4,6 +4,7 @@ Imports FarPoint.Win.Spread
 ''' The report windows opened from the menu: their search on the stand-in server, the rows they lay
 ''' into the grid, and printing to a preview.
 ''' </summary>
+<Collection("Ui")>
 Public Class ReportTests
 
 

@@ -16,6 +16,7 @@ Public Module Ui
     Private invoker As Control
     Private uiThread As Thread
     Private shellForm As F_MAIN
+    Private timer As Windows.Forms.Timer
 
     ''' <summary>Runs the action on the UI thread and passes on what it throws.</summary>
     Public Sub Run(ByVal action As Action)
@@ -78,12 +79,29 @@ Public Module Ui
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' Closes the windows as File > 끝내기 does and ends the UI thread (Mono's message loop there does not
+    ''' see the quit), then lets the finalizer free the fonts left while no other thread draws: at the
+    ''' process's end, beside a live UI thread, libgdiplus could free a font twice and abort the run.
+    ''' </summary>
+    Public Sub [Stop]()
+        If uiThread Is Nothing OrElse Not uiThread.IsAlive Then Return
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             timer.Dispose()
+                                             Application.Exit()
+                                         End Sub))
+        uiThread.Abort()
+        uiThread.Join()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
     Private Sub Start()
         Dim ready As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
                                   invoker = New Control()
                                   invoker.CreateControl()
-                                  Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+                                  timer = New Windows.Forms.Timer With {.Interval = 50}
                                   AddHandler timer.Tick, AddressOf Answer
                                   timer.Start()
                                   ready.Set()
@@ -130,3 +148,13 @@ Public Module Ui
         End If
     End Sub
 End Module
+
+''' <summary>The window tests share the UI thread; it ends when the last of them is done.</summary>
+<CollectionDefinition("Ui")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiCollection), IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Stop()
+    End Sub
+End Class
