@@ -61,7 +61,10 @@ WHERE (M.KIND = @KIND OR M.KIND = @MINUS OR @KIND = 'ALL')
   AND (ISNULL(@PART, '') = '' OR T.PART_CODE = @PART)
   AND (ISNULL(@TEAM, '') = '' OR T.TEAM_CODE = @TEAM)
 
-SELECT @T1 AS TITLE_1, @T2 AS TITLE_2, @T3 AS TITLE_3, R.*
+-- The sums are rounded to the data's precision (a tenth), so that no float residue shows: a stock
+-- that comes to nothing reads 0.
+SELECT @T1 AS TITLE_1, @T2 AS TITLE_2, @T3 AS TITLE_3, R.SEL, R.S1, R.S2, R.S3, R.S4, R.CELL_1, R.CELL_2, R.CELL_3, R.CELL_4,
+       ROUND(R.CELL_5, 1) AS CELL_5, ROUND(R.CELL_6, 1) AS CELL_6, ROUND(R.CELL_7, 1) AS CELL_7
 FROM (SELECT '1' AS SEL, 1 AS S1, GRP AS S2, 0 AS S3, PRD AS S4,
              GRP AS CELL_1, PRD AS CELL_2, STNO AS CELL_3, FNAME AS CELL_4,
              CASE WHEN @MEASURE = 'A' THEN SUM(AMT) ELSE SUM(QTY) END AS CELL_5, SUM(WGT) AS CELL_6, SUM(AMT) AS CELL_7

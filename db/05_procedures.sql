@@ -22,14 +22,14 @@ ORDER BY TEAM_CODE
 GO
 
 -- DEBIT NOTE: a customer's charges of one month (yyyyMM) by buyer, style, item and colour, with
--- the unit price (amount / weight) and the VAT (10 %). GUBUN: 1 dyeing, 2 dyeing finishing,
--- 3 printing, 4 printing finishing. Work type and job work/export are codes ('' for all); the
--- process is a process code, or 전체 for all.
+-- the unit price (amount / weight) and the VAT (10 %); sums are rounded to the data's precision, a
+-- tenth. GUBUN: 1 dyeing, 2 dyeing finishing, 3 printing, 4 printing finishing. Work type and job
+-- work/export are codes ('' for all); the process is a process code, or 전체 for all.
 CREATE PROCEDURE USP_PFP94211_SEARCH_1_NEW @YYYYMM VARCHAR(6) = '', @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @PART VARCHAR(10) = '', @TEAM VARCHAR(10) = '', @STNO NVARCHAR(30) = '', @GUBUN INT = 1, @BSEL VARCHAR(1) = '', @SJGU VARCHAR(1) = '', @RGCD VARCHAR(20) = '' AS
 SELECT ISNULL(B.BNAME, '') AS BUYER, M.STNO, ISNULL(F.K7111_FNAME, '') AS FNAME, ISNULL(M.CNAME, '') AS CNAME,
-       SUM(M.WGT) AS GWGT,
+       ROUND(SUM(M.WGT), 1) AS GWGT,
        CASE WHEN SUM(M.WGT) = 0 THEN 0 ELSE ROUND(SUM(M.AMT) / SUM(M.WGT), 2) END AS OPRI,
-       SUM(M.AMT) AS GAMT, ROUND(SUM(M.AMT) * 0.1, 0) AS CVAT, M.GJCODE AS RGCD
+       ROUND(SUM(M.AMT), 1) AS GAMT, ROUND(SUM(M.AMT) * 0.1, 0) AS CVAT, M.GJCODE AS RGCD
 FROM T_MOVE M
 LEFT OUTER JOIN T_ORDER O ON O.STNO = M.STNO
 LEFT OUTER JOIN T_BUYER B ON B.BUYER = O.BUYER
@@ -54,7 +54,7 @@ GO
 -- (0 day, 1 month, 2 style, 3 item, 4 sales team, 5 customer). With @SEBU '1' each key has a
 -- row per style under it (SEL 1) and its subtotal (SEL 2); without, only the key rows (SEL 2);
 -- SEL 3 is the grand total. Customer, division/part/team and the sales division/department
--- ('' for all) narrow the rows.
+-- ('' for all) narrow the rows. Sums are rounded to the data's precision, a tenth.
 CREATE PROCEDURE USP_PFP90007_SEARCH_1_NEW @SHEET INT = 0, @SEBU VARCHAR(1) = '1', @SDATE VARCHAR(8) = '', @EDATE VARCHAR(8) = '', @GCODE VARCHAR(6) = '', @DEPT VARCHAR(10) = '', @PART VARCHAR(10) = '', @TEAM VARCHAR(10) = '', @DEPT1 VARCHAR(4) = '', @DEPT2 VARCHAR(4) = '' AS
 SELECT CASE @SHEET WHEN 0 THEN M.MDATE WHEN 1 THEN SUBSTRING(M.MDATE, 1, 6) WHEN 2 THEN M.STNO
                    WHEN 3 THEN ISNULL(F.K7111_FNAME, '') WHEN 4 THEN ISNULL(T.TEAM_NAME, '') ELSE ISNULL(C.K7101_GNAME, '') END AS KEY_NAME,
@@ -74,7 +74,7 @@ WHERE M.KIND = 'COLOR_OUT'
   AND (ISNULL(@DEPT1, '') = '' OR B2.DEPT1 = @DEPT1)
   AND (ISNULL(@DEPT2, '') = '' OR T.DEPT2 = @DEPT2)
 
-SELECT R.SEL, R.KEY_NAME, R.STNO, R.QTY, R.WGT, R.AMT
+SELECT R.SEL, R.KEY_NAME, R.STNO, ROUND(R.QTY, 1) AS QTY, ROUND(R.WGT, 1) AS WGT, ROUND(R.AMT, 1) AS AMT
 FROM (SELECT '1' AS SEL, 1 AS S1, KEY_NAME AS S2, 0 AS S3, KEY_NAME, STNO, SUM(QTY) AS QTY, SUM(WGT) AS WGT, SUM(AMT) AS AMT
       FROM #ROWS WHERE @SEBU = '1' GROUP BY KEY_NAME, STNO
       UNION ALL

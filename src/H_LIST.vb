@@ -27,11 +27,14 @@ Public Class H_LIST
 
     Private Sub H_LIST_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         grdList.DataSource = SqlDS(listSQL, cn).Tables(0).DefaultView
+        txtFind_TextChanged(txtFind, EventArgs.Empty)
     End Sub
 
-    ' Keeps the rows whose columns contain the typed text.
+    ' Keeps the rows whose columns contain the typed text; text given before the rows are loaded
+    ' narrows them once they are.
     Private Sub txtFind_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtFind.TextChanged
         Dim view As DataView = CType(grdList.DataSource, DataView)
+        If view Is Nothing Then Exit Sub
         Dim text As String = txtFind.Text.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]")
         view.RowFilter = String.Join(" OR ", view.Table.Columns.Cast(Of DataColumn).Select(Function(c) "CONVERT([" & c.ColumnName & "], 'System.String') LIKE '%" & text & "%'"))
     End Sub

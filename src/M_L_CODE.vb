@@ -610,7 +610,7 @@ QUERY:
                         DR.Read()
 
                         'Display
-                        MOVE_CUSTOMER(DR)
+                        MOVE_FABRIC(DR)
 
                         DR.Close()
 

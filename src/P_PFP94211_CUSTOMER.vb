@@ -133,7 +133,7 @@ Partial Public Class P_PFP94211_CUSTOMER
             Call OBJ_GCODE(objGCODE, Windows.Forms.Keys.F1, "A")
         End If
     End Sub
-    Private Sub obj_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub obj_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles objGCODE.txtTextKeyDown
         If e.KeyCode = Keys.Enter Then
             If sender.Equals(objGCODE.txtText) = True Then
                 Call OBJ_GCODE(objGCODE, Windows.Forms.Keys.Enter, "A")

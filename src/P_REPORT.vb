@@ -25,10 +25,11 @@ Public Class P_REPORT
         btnSearch.Visible = False
         Dim fields As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
         For Each obj As SelectBase In New SelectBase() {objNAME, objTOP, objBOTTOM, objREPEAT, objORIENT, objCENTER}
-            obj.Size = New Size(If(obj Is objNAME, 300, 220), 25)
+            obj.Size = New Size(If(obj Is objNAME, 300, If(TypeOf obj Is RadioSelect, 340, 220)), 25)
             fields.Controls.Add(obj)
         Next
-        pnlTop.Height = 64
+        ClientSize = New Size(1184, 566)
+        pnlTop.Height = 70
         pnlTop.Controls.Add(fields)
         pnlMain.Controls.Add(grdREPORT)
         Call DATA_SEARCH()

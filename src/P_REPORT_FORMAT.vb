@@ -32,6 +32,11 @@ Public Class P_REPORT_FORMAT
     Protected xSEL As String = "C"
     Protected xRGCD_CODE As String = "ALL"
     Private title As String = "★" & "공정"
+    ''' <summary>
+    ''' A report that inherits this form names itself here for the header; empty, each sheet takes
+    ''' the process cover's title below.
+    ''' </summary>
+    Protected xREPORT_TITLE As String = ""
     Private dsT As DataTable
 #End Region
 
@@ -498,6 +503,7 @@ Public Class P_REPORT_FORMAT
                 Case 7      '종합현황
                     Call M_SPREAD.setData(Me.vS1, ColIDX, RowIDX, xBSEL & Space(1) & xJBGU & " S/# " & xTITLE & Space(1) & title & " 종합 현황", "", False)
             End Select
+            If Me.xREPORT_TITLE <> "" Then Call M_SPREAD.setData(Me.vS1, ColIDX, RowIDX, xBSEL & Space(1) & xJBGU & " S/# " & xTITLE & Space(1) & Me.xREPORT_TITLE, "", False)
 
         End If
         Me.vS1.Sheets(Me.vS1.ActiveSheetIndex).Cells(RowIDX, ColIDX).CellType = Me.TextCellType1

@@ -14,6 +14,13 @@ Public Class P_REPORT_MOVE
         xSEL = xPERIOD
         xRGCD_CODE = xRGCD
     End Sub
+
+    ' The header names the report by the caption its menu item gave; the cover sheet, searching
+    ' each sheet's own procedure, keeps its titles.
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        If xPROCEDURE <> "" Then xREPORT_TITLE = Text
+        MyBase.OnLoad(e)
+    End Sub
 End Class
 
 ''' <summary>

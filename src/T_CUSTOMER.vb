@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>The customer most recently found (PFK7101), as M_STYLE keeps the style.</summary>
+''' <summary>The customer most recently found (PFK7101, or TSL15 for knitting), as M_STYLE keeps the style.</summary>
 Module T_CUSTOMER
     Public D_CUSTOMER As T_CUSTOMER_AREA
     Public Structure T_CUSTOMER_AREA
@@ -19,8 +19,10 @@ Module T_CUSTOMER
         Return True
     End Function
 
+    ''' <summary>Fills D_CUSTOMER from a customer row: PFK7101's, or the knitting company's (TSL15: KCODE, KNAME).</summary>
     Public Sub MOVE_CUSTOMER(ByVal drCUSTOMER As SqlDataReader)
-        D_CUSTOMER.GCODE = Trim(drCUSTOMER("K7101_GCODE"))
-        D_CUSTOMER.GNAME = Trim(drCUSTOMER("K7101_GNAME"))
+        Dim xKNITTING As Boolean = Enumerable.Range(0, drCUSTOMER.FieldCount).Any(Function(i) drCUSTOMER.GetName(i) = "KNAME")
+        D_CUSTOMER.GCODE = Trim(drCUSTOMER(If(xKNITTING, "KCODE", "K7101_GCODE")))
+        D_CUSTOMER.GNAME = Trim(drCUSTOMER(If(xKNITTING, "KNAME", "K7101_GNAME")))
     End Sub
 End Module

@@ -13,9 +13,13 @@ Module T_FABRIC
         command.Parameters.AddWithValue("@FCODE", xFCODE)
         Using dr As SqlDataReader = command.ExecuteReader()
             If Not dr.Read() Then Return False
-            D_FABRIC.FCODE = Trim(dr("K7111_FCODE"))
-            D_FABRIC.FNAME = Trim(dr("K7111_FNAME"))
+            MOVE_FABRIC(dr)
         End Using
         Return True
     End Function
+
+    Public Sub MOVE_FABRIC(ByVal drFABRIC As SqlDataReader)
+        D_FABRIC.FCODE = Trim(drFABRIC("K7111_FCODE"))
+        D_FABRIC.FNAME = Trim(drFABRIC("K7111_FNAME"))
+    End Sub
 End Module

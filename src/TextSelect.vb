@@ -11,6 +11,7 @@ Public Class TextSelect
     Public Property TextBoxSource As Object
     Public Property TextBoxSQL As Object
     Public Event txtTextLostFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event txtTextKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
 
     Public Sub New()
         AddInput(txtText)
@@ -36,5 +37,9 @@ Public Class TextSelect
 
     Private Sub txtText_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtText.LostFocus
         RaiseEvent txtTextLostFocus(sender, e)
+    End Sub
+
+    Private Sub txtText_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtText.KeyDown
+        RaiseEvent txtTextKeyDown(sender, e)
     End Sub
 End Class

@@ -92,6 +92,10 @@ Public Class FormTests
     Public Sub ThePrintSettingsAreAddedChangedAndDeleted()
         Dim form As P_REPORT = CType(Ui.Open("MENUREPORTUPLOAD"), P_REPORT)
         Try
+            ' The window opens with every field and every choice in sight.
+            Dim hidden As Func(Of Control, IEnumerable(Of String)) = Nothing
+            hidden = Function(c) c.Controls.Cast(Of Control).Where(Function(x) x.Visible AndAlso Not c.ClientRectangle.Contains(x.Bounds)).Select(Function(x) x.GetType().Name & " " & x.Text).Concat(c.Controls.Cast(Of Control).SelectMany(hidden))
+            Ui.Run(Sub() Assert.Empty(hidden(form.pnlTop)))
             Ui.Messages.Clear()
             Ui.Run(Sub()
                        form.objNAME.Data = "TEST_REPORT"

@@ -47,6 +47,8 @@ Public Class ReportTests
             ' The header takes the style's customer, vendor and order.
             Assert.Equal("사업장: 베트남 (주)velsarix  업체: 한빛섬유", sheet.Cells(0, 0).Text)
             Assert.Equal("작업기준: 전체  ORDER.NO: OD-1001", sheet.Cells(2, 0).Text)
+            ' The title names the report by its menu item's caption.
+            Assert.Equal("본작업 전체 S/# ST-1001 업체별 오더 수주 현황", sheet.Cells(3, 3).Text)
 
             Ui.PreviewPages.Clear()
             Ui.Run(Sub() report.tsbMain5.PerformButtonClick())
@@ -96,6 +98,16 @@ Public Class ReportTests
                           "   |월 계|202612||155|69.7",
                           "    |년 계|2026||250|112.5",
                           " |합 계|||250|112.5"}, Ui.Rows(report.vS1, 8))
+        Finally
+            Close(report)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AStockThatComesToNothingTotalsExactlyZero()
+        Dim report As P_REPORT_FORMAT = Search("업체별ToolStripMenuItem13", "ST-1001")
+        Try
+            Assert.Equal(" |합 계|||0|0", Ui.Rows(report.vS1, 8).Last())
         Finally
             Close(report)
         End Try

@@ -4,7 +4,8 @@ Imports System.Threading
 ''' <summary>
 ''' Runs the program's windows on one UI thread with a message loop, as the program does, and
 ''' answers its modal dialogs from a timer on that thread: the login dialog from Logins, the
-''' pick-lists from Picks (the first row holding the text is chosen), message boxes (their text goes
+''' pick-lists from Picks (the first row holding the text is chosen; with "", the first row the list
+''' opened with), message boxes (their text goes
 ''' to Messages; they are answered Yes) and print previews (the pages the document prints go to
 ''' PreviewPages).
 ''' </summary>
@@ -134,7 +135,8 @@ Public Module Ui
         End If
         Dim pick As H_LIST = forms.OfType(Of H_LIST)().FirstOrDefault()
         If pick IsNot Nothing AndAlso Picks.Count > 0 Then
-            pick.txtFind.Text = Picks.Dequeue()
+            Dim find As String = Picks.Dequeue()
+            If find <> "" Then pick.txtFind.Text = find
             pick.BeginInvoke(New MethodInvoker(AddressOf pick.Choose))
             Return
         End If
