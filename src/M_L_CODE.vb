@@ -213,7 +213,7 @@ Module M_L_CODE
     End Function
 
     '달력 선택
-    Public Function OBJ_CAL(ByVal SDATE As String) As Boolean
+    Public Function OBJ_CAL(ByRef SDATE As String) As Boolean
 
         Try
 
@@ -221,6 +221,11 @@ Module M_L_CODE
 
             Dim _H_CAL As New Cal(SendPipe, SDATE)
             _H_CAL.ShowDialog()
+
+            If SendPipe.RetValue <> "" Then
+                SDATE = SendPipe.RetValue
+                Return (True)
+            End If
 
         Catch ex As Exception
             MsgLogBox(ex)
@@ -230,7 +235,7 @@ Module M_L_CODE
     End Function
 
     '달력 선택
-    Public Function OBJ_CAL_DB(ByVal SDATE As String, ByVal EDATE As String) As Boolean
+    Public Function OBJ_CAL_DB(ByRef SDATE As String, ByRef EDATE As String) As Boolean
 
         Try
 
@@ -238,6 +243,12 @@ Module M_L_CODE
 
             Dim _H_CAL As New Cal_DB(SendPipe, SDATE, EDATE)
             _H_CAL.ShowDialog()
+
+            If SendPipe.RetValue <> "" Then
+                SDATE = GET_SPLIT(SendPipe.RetValue, 0, "^")
+                EDATE = GET_SPLIT(SendPipe.RetValue, 1, "^")
+                Return (True)
+            End If
 
         Catch ex As Exception
             MsgLogBox(ex)
@@ -440,6 +451,7 @@ QUERY:
 
                 setData(spr, setCol, setRow, STR2CODE(SendPipe.RetValue, 0, "]", "]"), "", False)
                 setCell(spr, setCol, setRow, STR2CODE(SendPipe.RetValue, 6, "[", "]"), "")
+                OBJ_GCODE = True
 
             End If
 
@@ -565,6 +577,7 @@ QUERY:
 
                 setData(spr, setCol, setRow, STR2CODE(SendPipe.RetValue, 0, "]", "]"), "", False)
                 setCell(spr, setCol, setRow, STR2CODE(SendPipe.RetValue, 6, "[", "]"), "")
+                OBJ_DEPT = True
 
             End If
 

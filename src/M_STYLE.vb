@@ -120,7 +120,8 @@ Module T_STYLE
     End Function
 
     ''' <summary>
-    ''' Returns {STNO, ORD_GUBN, SMP_GUBN}. All three are "" when nothing matches or on error.
+    ''' Returns {STNO, ORD_GUBN, SMP_GUBN}; a NULL column reads "". All three are "" when nothing
+    ''' matches or on error.
     ''' </summary>
     Public Function SEARCH_STNO_KNITTING(ByVal STNO As String) As String()
         Dim result(2) As String
@@ -151,8 +152,8 @@ Module T_STYLE
             drTMP.Read()
 
             result(0) = Trim(drTMP("STNO"))
-            result(1) = Trim(drTMP("ORD_GUBN"))
-            result(2) = Trim(drTMP("SMP_GUBN"))
+            If Not IsDBNull(drTMP("ORD_GUBN")) Then result(1) = Trim(drTMP("ORD_GUBN"))
+            If Not IsDBNull(drTMP("SMP_GUBN")) Then result(2) = Trim(drTMP("SMP_GUBN"))
 
             drTMP.Close()
 

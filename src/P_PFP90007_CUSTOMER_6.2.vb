@@ -123,6 +123,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
     Catch ex As Exception
       MsgLogBox(ex)
+      Call SPR_END(cboDEPT1)
       Return False
     End Try
 

@@ -220,7 +220,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
       cboDEPT1.Sheets(cboDEPT1.ActiveSheetIndex).PrintInfo = pi
 
     Catch ex As Exception
-
+      MsgLogBox(ex)
     End Try
 
   End Sub

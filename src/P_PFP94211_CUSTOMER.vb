@@ -168,7 +168,8 @@ Partial Public Class P_PFP94211_CUSTOMER
             CVAT = 0.0
 
 
-            ' The sheet is disabled while loading and is enabled again only once rows are found.
+            ' The sheet is disabled while loading and is enabled again once rows are found, or when
+            ' the search stops short or fails.
             cboDEPT1.Enabled = False '//data값이 없을때 다시 누르면 모래시계 표시때문에 추가
             ProgressBar1.Visible = True
             PanelP11.Visible = True
@@ -200,6 +201,9 @@ Partial Public Class P_PFP94211_CUSTOMER
             If objYEAR.cboText.Text <> "" Then
                 xYYYYMM = Mid(DATE2STR(CDate(objYEAR.cboText.Text)), 1, 6)
             Else
+                ProgressBar1.Visible = False
+                PanelP11.Visible = False
+                cboDEPT1.Enabled = True
                 Exit Function
             End If
 
@@ -212,6 +216,9 @@ Partial Public Class P_PFP94211_CUSTOMER
                 Call MsgBoxEx("업체 선택 후 다시 검색 하시기 바랍니다. ", MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
                 grpCond.Visible = True
                 objGCODE.Focus()
+                ProgressBar1.Visible = False
+                PanelP11.Visible = False
+                cboDEPT1.Enabled = True
                 Exit Function
 
             End If
@@ -390,10 +397,10 @@ Partial Public Class P_PFP94211_CUSTOMER
                     If DR01("CNAME") <> "" And DR01("CNAME") <> " " Then
                         '//텍스트 값이 16넘을시 높이 확대
                         If Len(DR01("CNAME")) / 16 > 1 Then
-                            ' Past 16 characters the height follows the text length. Len / 16 * 16
-                            ' is simply Len, so a 40-character name gives a 40-pixel row. At 16
+                            ' Past 16 characters the row takes 16 pixels for each line of 16
+                            ' characters, so a 40-character name gives three lines, 48 pixels. At 16
                             ' characters or fewer the height is left unchanged.
-                            cboDEPT1.ActiveSheet.SetRowHeight(iRow, CInt(Len(DR01("CNAME")) / 16 * 16))
+                            cboDEPT1.ActiveSheet.SetRowHeight(iRow, CInt(Math.Ceiling(Len(DR01("CNAME")) / 16) * 16))
                         End If
                     Else
                         ' Blank names get the 16-pixel height that the total rows use.
@@ -505,6 +512,10 @@ Partial Public Class P_PFP94211_CUSTOMER
 
         Catch ex As Exception
             MsgLogBox(ex)
+            ProgressBar1.Visible = False
+            PanelP11.Visible = False
+            cboDEPT1.Enabled = True
+            Call SPR_END(cboDEPT1)
             DATA_SEARCH01 = False
         End Try
     End Function
@@ -859,7 +870,7 @@ Partial Public Class P_PFP94211_CUSTOMER
 
 
         Catch ex As Exception
-
+            MsgLogBox(ex)
         End Try
 
 

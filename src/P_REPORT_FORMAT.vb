@@ -419,6 +419,12 @@ Public Class P_REPORT_FORMAT
             Return True
         Catch ex As Exception
             Call M_CTR.MsgLogBox(ex)
+            Me.Cursor = Cursors.Arrow
+            Me.ProgressBar1.Visible = False
+            Me.PanelP11.Visible = False
+            Me.vS1.Enabled = True
+            Me.vS1.Visible = True
+            Call M_SPREAD.SPR_END(Me.vS1)
             Return False
         End Try
     End Function
@@ -793,7 +799,7 @@ Public Class P_REPORT_FORMAT
             Me.vS1.Sheets(Me.vS1.ActiveSheetIndex).PrintInfo = pi
 
         Catch ex As Exception
-
+            Call M_CTR.MsgLogBox(ex)
         End Try
     End Sub
 #End Region

@@ -12,6 +12,8 @@ Public Class FormTests
             Ui.Messages.Clear()
             Ui.Run(Sub() note.btnSearch.PerformClick())
             Assert.Equal({"업체 선택 후 다시 검색 하시기 바랍니다. "}, Ui.Messages)
+            ' The search stopped for want of a customer, here and at the form's load, leaves the sheet in use.
+            Assert.Equal({True, False}, {note.cboDEPT1.Enabled, note.PanelP11.Visible})
 
             Ui.Picks.Enqueue("한빛섬유")
             Ui.Run(Sub() note.objGCODE.btnTitle.PerformClick())

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The typed lookups of M_L_CODE, called as their forms call them (text typed in a TextSelect, then
-''' Enter), and the DEBIT NOTE's customer field on Enter. A pick-list that should not open is
+''' Enter), its calendars, and the DEBIT NOTE's customer field on Enter. A pick-list that should not open is
 ''' answered with another row, so that the test fails instead of waiting.
 ''' </summary>
 <Collection("Ui")>
@@ -40,6 +40,18 @@ Public Class LookupTests
         Assert.Equal({"True", "CVC 30S 싱글", "000001"}, Typed("CVC 30S 싱글", Function(f) M_L_CODE.OBJ_FCODE(f, Keys.Enter)))
         Ui.Picks.Enqueue("NYLON")
         Assert.Equal({"True", "T/C 20S 후라이스", "000002"}, Typed("2", Function(f) M_L_CODE.OBJ_FCODE(f, Keys.Enter)))
+    End Sub
+
+    <Fact>
+    Public Sub TheCalendarsHandBackTheDayOrThePeriodPicked()
+        Ui.Shell()
+        Dim day As String = "20261201", first As String = "20261101", last As String = "20261130"
+        Dim found As Boolean() = Nothing
+        Ui.Dates.Enqueue(New SelectionRange(#12/15/2026#, #12/15/2026#))
+        Ui.Dates.Enqueue(New SelectionRange(#11/2/2026#, #11/20/2026#))
+        Ui.Run(Sub() found = {M_L_CODE.OBJ_CAL(day), M_L_CODE.OBJ_CAL_DB(first, last)})
+        Assert.Equal({True, True}, found)
+        Assert.Equal({"20261215", "20261102", "20261120"}, {day, first, last})
     End Sub
 
     <Fact>

@@ -133,6 +133,24 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ASearchThatFailsOnTheServerLeavesTheGridInUse()
+        Dim report As P_REPORT_FORMAT = CType(Ui.Open("업체별ToolStripMenuItem5"), P_REPORT_FORMAT)
+        Try
+            ' The report names a procedure that the server lacks.
+            GetType(P_REPORT_FORMAT).GetField("xPROCEDURE", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(report, "USP_NO_SUCH")
+            Ui.Messages.Clear()
+            Ui.Run(Sub()
+                       report.objSTYLE.Data = "ST-1001"
+                       report.btnSearch.PerformClick()
+                   End Sub)
+            Assert.Contains("USP_NO_SUCH", Ui.Messages.Single())
+            Assert.Equal({True, True, False, False}, {report.vS1.Enabled, report.vS1.Visible, report.PanelP11.Visible, report.Cursor Is Cursors.WaitCursor})
+        Finally
+            Close(report)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheProcessComesFromTheCaptionOrFromTheProcessMenu()
         Dim total As Func(Of P_REPORT_FORMAT, String) = Function(r) Ui.Rows(r.vS1, 8).Last()
         Dim knitting As P_REPORT_FORMAT = Search("M_ORD_CANCEL_KNITTING", "ST-1001")

@@ -1,4 +1,5 @@
 ''' <summary>The style lookups of M_STYLE.vb (module T_STYLE) against the stand-in server's db/.</summary>
+<Collection("Ui")>
 Public Class StyleTests
     Public Sub New()
         Server.Connect()
@@ -53,6 +54,20 @@ Public Class StyleTests
         Assert.Equal({"KN-3001", "본작업", ""}, T_STYLE.SEARCH_STNO_KNITTING("KN-3001"))
         Assert.Equal({"KS-4001", "샘플", "A"}, T_STYLE.SEARCH_STNO_KNITTING("KS-4001"))
         Assert.Equal({"", "", ""}, T_STYLE.SEARCH_STNO_KNITTING("NO-SUCH"))
+        ' A sample not graded yet: its NULL grade reads "", and the connection goes on serving.
+        Dim command As New SqlClient.SqlCommand("INSERT INTO JWDB_VIET.DBO.SMP_MAIN VALUES (N'SMP-4002', N'KS-4002', N'샘플', NULL)", cn)
+        command.ExecuteNonQuery()
+        Try
+            ' On the UI thread, where a message box it shows is answered.
+            Dim found As String() = Nothing
+            Ui.Messages.Clear()
+            Ui.Run(Sub() found = T_STYLE.SEARCH_STNO_KNITTING("KS-4002"))
+            Assert.Empty(Ui.Messages)
+            Assert.Equal({"KS-4002", "샘플", ""}, found)
+        Finally
+            command.CommandText = "DELETE FROM JWDB_VIET.DBO.SMP_MAIN WHERE SMP_NO = N'SMP-4002'"
+            command.ExecuteNonQuery()
+        End Try
     End Sub
 
     Private Shared Function Fields() As String()

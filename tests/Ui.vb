@@ -5,13 +5,14 @@ Imports System.Threading
 ''' Runs the program's windows on one UI thread with a message loop, as the program does, and
 ''' answers its modal dialogs from a timer on that thread: the login dialog from Logins, the
 ''' pick-lists from Picks (the first row holding the text is chosen; with "", the first row the list
-''' opened with), message boxes (their text goes
-''' to Messages; they are answered Yes) and print previews (the pages the document prints go to
-''' PreviewPages).
+''' opened with), the calendars from Dates (the range is picked as a click picks it), message
+''' boxes (their text goes to Messages; they are answered Yes) and print previews (the pages the
+''' document prints go to PreviewPages).
 ''' </summary>
 Public Module Ui
     Public ReadOnly Logins As New Queue(Of String())
     Public ReadOnly Picks As New Queue(Of String)
+    Public ReadOnly Dates As New Queue(Of SelectionRange)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly PreviewPages As New List(Of Integer)
     Private invoker As Control
@@ -114,7 +115,7 @@ Public Module Ui
         ready.WaitOne()
     End Sub
 
-    ' One dialog a tick: a message box first, then a print preview, a pick-list, the login dialog.
+    ' One dialog a tick: a message box first, then a print preview, a calendar, a pick-list, the login dialog.
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not f.IsDisposed).ToArray()
         Dim box As Form = forms.FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
@@ -131,6 +132,13 @@ Public Module Ui
             preview.Document.Print()
             PreviewPages.Add(controller.GetPreviewPageInfo().Length)
             preview.Close()
+            Return
+        End If
+        Dim calendar As Cal = forms.OfType(Of Cal)().FirstOrDefault()
+        If calendar IsNot Nothing AndAlso Dates.Count > 0 Then
+            Dim month As MonthCalendar = calendar.Controls.OfType(Of MonthCalendar)().Single()
+            month.SelectionRange = Dates.Dequeue()
+            GetType(MonthCalendar).GetMethod("OnDateSelected", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(month, {New DateRangeEventArgs(month.SelectionStart, month.SelectionEnd)})
             Return
         End If
         Dim pick As H_LIST = forms.OfType(Of H_LIST)().FirstOrDefault()
