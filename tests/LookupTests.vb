@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The typed lookups of M_L_CODE, called as their forms call them (text typed in a TextSelect, then
-''' Enter), its calendars, and the DEBIT NOTE's customer field on Enter. A pick-list that should not open is
-''' answered with another row, so that the test fails instead of waiting.
+''' Enter), its calendars, and the DEBIT NOTE's customer field on Enter. A pick-list that should
+''' not open is answered with another row, so that the test fails instead of waiting.
 ''' </summary>
 <Collection("Ui")>
 Public Class LookupTests
