@@ -26,7 +26,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
   Private Sub FORM_INIT()
 
     Call TLS_SET(tlsMain, New Boolean() {True, True, True, True, True}, New Boolean() {False, False, False, False, True}, Nothing)
-    Call grpCondHide(cboDEPT1)
+    Call grpCondHide(vS1)
     grpCond.Visible = False
 
     If System.IO.Directory.Exists(Application.StartupPath & "\REPORT_XML\") = False Then
@@ -36,7 +36,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
     Call OpenSpreadFile(Application.StartupPath & "\REPORT_XML\" & xREPORT_NAME & ".xml")
 
     ' The first sheet opens with the detail option locked on, as the sheet rule says.
-    Call cboDEPT1_ActiveSheetChanged(cboDEPT1, EventArgs.Empty)
+    Call vS1_ActiveSheetChanged(vS1, EventArgs.Empty)
 
   End Sub
 
@@ -54,7 +54,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
   Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
 
     ' Keeps the template row's formatting, drops every row under it.
-    With cboDEPT1.ActiveSheet
+    With vS1.ActiveSheet
       .ClearRange(pROW, 0, 1, .ColumnCount, True)
       .ClearRange(pROW + 1, 0, .RowCount, .ColumnCount, False)
       .RowCount = pROW + 1
@@ -77,19 +77,19 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
       ' The sheet index picks the key the rows are grouped by; the code lists give the selected
       ' codes, "" for all.
-      M_L_VAR.DS01 = M_G_DB.PrcDS("[USP_PFP90007_SEARCH_1_NEW]", M_L_VAR.cn, cboDEPT1.ActiveSheetIndex, IIf(detail, "1", "0"), _
+      M_L_VAR.DS01 = M_G_DB.PrcDS("[USP_PFP90007_SEARCH_1_NEW]", M_L_VAR.cn, vS1.ActiveSheetIndex, IIf(detail, "1", "0"), _
                                   M_G_CONV.DATE2STR(objDATE.SDATE), M_G_CONV.DATE2STR(objDATE.EDATE), objGCODE.Code, _
                                   objDEPT_CODE.cboText.SelectedItem, objPART_CODE.cboText.SelectedItem, objTEAM_CODE.cboText.SelectedItem, _
                                   objDEPT1_CODE.cboText.SelectedItem, objDEPT2_CODE.cboText.SelectedItem)
 
       If M_L_VAR.DS01.Tables(0).Rows.Count = 0 Then
-        Call SPR_END(cboDEPT1)
+        Call SPR_END(vS1)
         Call MsgBoxEx("[조건]을 만족하는 [자료]가 없습니다.", 0, Nothing, Nothing, Nothing, "", "", "")
         Return False
       End If
 
-      With cboDEPT1.ActiveSheet
-        cboDEPT1.SuspendLayout()
+      With vS1.ActiveSheet
+        vS1.SuspendLayout()
         ' Key cells merge over their style rows and subtotal.
         .SetColumnMerge(0, FarPoint.Win.Spread.Model.MergePolicy.Always)
 
@@ -99,31 +99,31 @@ Partial Public Class P_PFP90007_CUSTOMER_6
             .CopyRange(pROW, 0, iRow, 0, 1, .ColumnCount, False)
           End If
 
-          Call setData(cboDEPT1, 0, iRow, DR("KEY_NAME"), "", False)
-          Call setData(cboDEPT1, 1, iRow, DR("STNO"), "", False)
-          Call setData(cboDEPT1, 2, iRow, DR("QTY"), "", False)
-          Call setData(cboDEPT1, 3, iRow, DR("WGT"), "", False)
-          Call setData(cboDEPT1, 4, iRow, DR("AMT"), "", False)
+          Call setData(vS1, 0, iRow, DR("KEY_NAME"), "", False)
+          Call setData(vS1, 1, iRow, DR("STNO"), "", False)
+          Call setData(vS1, 2, iRow, DR("QTY"), "", False)
+          Call setData(vS1, 3, iRow, DR("WGT"), "", False)
+          Call setData(vS1, 4, iRow, DR("AMT"), "", False)
 
           ' With the detail rows a key's total is a subtotal under its styles; without, the key
           ' rows are the report itself and stay plain.
           If DR("SEL") = "2" And detail = True Then
-            Call setData(cboDEPT1, 1, iRow, "소 계", "", False)
+            Call setData(vS1, 1, iRow, "소 계", "", False)
             .Cells(iRow, 1, iRow, .ColumnCount - 1).BackColor = M_CTR.cRPTETOT1
           ElseIf DR("SEL") = "3" Then
-            Call setData(cboDEPT1, 0, iRow, "합 계", "", False)
+            Call setData(vS1, 0, iRow, "합 계", "", False)
             .Cells(iRow, 0, iRow, .ColumnCount - 1).BackColor = M_CTR.cRPTETOT2
           End If
           iRow = iRow + 1
         Next
       End With
 
-      Call SPR_END(cboDEPT1)
+      Call SPR_END(vS1)
       Return True
 
     Catch ex As Exception
       MsgLogBox(ex)
-      Call SPR_END(cboDEPT1)
+      Call SPR_END(vS1)
       Return False
     End Try
 
@@ -131,7 +131,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
   ''' <summary>Row 1 states the period and the customer of the search.</summary>
   Private Sub HEADER_SETTING()
-    Call setData(cboDEPT1, 0, 1, "출고기간: " & Format(objDATE.SDATE, "yyyy-MM-dd") & " ~ " & Format(objDATE.EDATE, "yyyy-MM-dd") & _
+    Call setData(vS1, 0, 1, "출고기간: " & Format(objDATE.SDATE, "yyyy-MM-dd") & " ~ " & Format(objDATE.EDATE, "yyyy-MM-dd") & _
                  "   업체: " & IIf(objGCODE.Data = "", "전체", objGCODE.Data), "", False)
   End Sub
 #End Region

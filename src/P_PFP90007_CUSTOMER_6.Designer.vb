@@ -16,7 +16,7 @@ Partial Class P_PFP90007_CUSTOMER_6
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.cboDEPT1 = New Calvenex.SpreadP1
+        Me.vS1 = New Calvenex.SpreadP1
         Me.vS1_Sheet1 = New FarPoint.Win.Spread.SheetView
         Me.objDATE = New Calvenex.TermSelect
         Me.objSEBUCHK = New Calvenex.CheckSelect
@@ -34,7 +34,7 @@ Partial Class P_PFP90007_CUSTOMER_6
         Me.pnlTop.SuspendLayout()
         Me.grpCond.SuspendLayout()
         Me.pnlMain.SuspendLayout()
-        CType(Me.cboDEPT1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.vS1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.vS1_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -70,14 +70,14 @@ Partial Class P_PFP90007_CUSTOMER_6
         '
         'pnlMain
         '
-        Me.pnlMain.Controls.Add(Me.cboDEPT1)
+        Me.pnlMain.Controls.Add(Me.vS1)
         '
-        'cboDEPT1
+        'vS1
         '
-        Me.cboDEPT1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cboDEPT1.Name = "cboDEPT1"
-        Me.cboDEPT1.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.vS1_Sheet1})
-        Me.cboDEPT1.TabIndex = 9
+        Me.vS1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.vS1.Name = "vS1"
+        Me.vS1.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.vS1_Sheet1})
+        Me.vS1.TabIndex = 9
         '
         'vS1_Sheet1
         '
@@ -147,7 +147,7 @@ Partial Class P_PFP90007_CUSTOMER_6
         Me.pnlTop.ResumeLayout(False)
         Me.grpCond.ResumeLayout(False)
         Me.pnlMain.ResumeLayout(False)
-        CType(Me.cboDEPT1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.vS1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.vS1_Sheet1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -1,7 +1,7 @@
 Partial Public Class P_PFP90007_CUSTOMER_6
   Inherits Calvenex.B_PFP1
 
-  Friend WithEvents cboDEPT1 As Calvenex.SpreadP1
+  Friend WithEvents vS1 As Calvenex.SpreadP1
   Friend WithEvents objDEPT As Calvenex.ComboSelect
   Friend WithEvents objPART As Calvenex.ComboSelect
   Friend WithEvents objTEAM As Calvenex.ComboSelect
@@ -106,7 +106,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 #Region "TOOL MENU"
   Public Overrides Sub tlbMain_Click(ByVal btn As ToolStripSplitButton)
 
-    Dim iRow = cboDEPT1.ActiveSheet.ActiveRow.Index
+    Dim iRow = vS1.ActiveSheet.ActiveRow.Index
 
     If btn.Equals(tsbMain1) Then
       Try
@@ -129,7 +129,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
     If btn.Equals(tsbMain5) Then
       ' Page settings are applied to the active sheet before it prints.
       Call form_print_setting_VS1()
-      cboDEPT1.PrintSheet(cboDEPT1.ActiveSheetIndex)
+      vS1.PrintSheet(vS1.ActiveSheetIndex)
     End If
 
   End Sub
@@ -144,7 +144,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
     Try
       ' Open errors are shown to the user, and the return value is not acted on.
-      bRetval = cboDEPT1.Open(strFilename)
+      bRetval = vS1.Open(strFilename)
     Catch ex As Exception
       MsgBoxEx(ex.Message).ToString()
     End Try
@@ -217,7 +217,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
       End With
 
-      cboDEPT1.Sheets(cboDEPT1.ActiveSheetIndex).PrintInfo = pi
+      vS1.Sheets(vS1.ActiveSheetIndex).PrintInfo = pi
 
     Catch ex As Exception
       MsgLogBox(ex)
@@ -294,12 +294,12 @@ Partial Public Class P_PFP90007_CUSTOMER_6
   End Sub
 #End Region
 
-#Region "cboDEPT1 : ActiveSheetChanged"
-  Private Sub cboDEPT1_ActiveSheetChanged(sender As Object, e As EventArgs) Handles cboDEPT1.ActiveSheetChanged
+#Region "vS1 : ActiveSheetChanged"
+  Private Sub vS1_ActiveSheetChanged(sender As Object, e As EventArgs) Handles vS1.ActiveSheetChanged
 
     ' Only the sixth sheet (index 5) lets the user toggle the option. Every other sheet forces it
     ' checked and locks it.
-    If cboDEPT1.ActiveSheetIndex + 1 <> 6 Then
+    If vS1.ActiveSheetIndex + 1 <> 6 Then
       objSEBUCHK.objCheck(0).Enabled = False
       objSEBUCHK.objCheck(0).Checked = True
     Else

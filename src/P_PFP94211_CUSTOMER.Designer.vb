@@ -19,7 +19,7 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
     Private Sub InitializeComponent()
         Me.PanelP11 = New Calvenex.PanelP1
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
-        Me.cboDEPT1 = New Calvenex.SpreadP1
+        Me.vS1 = New Calvenex.SpreadP1
         Me.vS1_Sheet1 = New FarPoint.Win.Spread.SheetView
         Me.objDEPT2 = New Calvenex.ComboSelect
         Me.objDEPT1 = New Calvenex.ComboSelect
@@ -49,7 +49,7 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
         Me.grpCond.SuspendLayout()
         Me.pnlMain.SuspendLayout()
         Me.PanelP11.SuspendLayout()
-        CType(Me.cboDEPT1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.vS1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.vS1_Sheet1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -112,7 +112,7 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
         '
         'pnlMain
         '
-        Me.pnlMain.Controls.Add(Me.cboDEPT1)
+        Me.pnlMain.Controls.Add(Me.vS1)
         Me.pnlMain.Controls.Add(Me.PanelP11)
         Me.pnlMain.Location = New System.Drawing.Point(0, 89)
         Me.pnlMain.Size = New System.Drawing.Size(1184, 477)
@@ -137,19 +137,19 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
         Me.ProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Continuous
         Me.ProgressBar1.TabIndex = 9
         '
-        'cboDEPT1
+        'vS1
         '
-        Me.cboDEPT1.AccessibleDescription = ""
-        Me.cboDEPT1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.cboDEPT1.Location = New System.Drawing.Point(0, 0)
-        Me.cboDEPT1.Name = "cboDEPT1"
-        Me.cboDEPT1.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.vS1_Sheet1})
-        Me.cboDEPT1.Size = New System.Drawing.Size(1184, 477)
-        Me.cboDEPT1.TabIndex = 9
+        Me.vS1.AccessibleDescription = ""
+        Me.vS1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.vS1.Location = New System.Drawing.Point(0, 0)
+        Me.vS1.Name = "vS1"
+        Me.vS1.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.vS1_Sheet1})
+        Me.vS1.Size = New System.Drawing.Size(1184, 477)
+        Me.vS1.TabIndex = 9
         InputMap1.Put(New FarPoint.Win.Spread.Keystroke(System.Windows.Forms.Keys.Return, System.Windows.Forms.Keys.None), FarPoint.Win.Spread.SpreadActions.MoveToNextColumn)
         InputMap1.Put(New FarPoint.Win.Spread.Keystroke(System.Windows.Forms.Keys.Left, System.Windows.Forms.Keys.None), FarPoint.Win.Spread.SpreadActions.MoveToPreviousColumn)
         InputMap1.Put(New FarPoint.Win.Spread.Keystroke(System.Windows.Forms.Keys.Right, System.Windows.Forms.Keys.None), FarPoint.Win.Spread.SpreadActions.MoveToNextColumn)
-        Me.cboDEPT1.SetInputMap(FarPoint.Win.Spread.InputMapMode.WhenAncestorOfFocused, FarPoint.Win.Spread.OperationMode.Normal, InputMap1)
+        Me.vS1.SetInputMap(FarPoint.Win.Spread.InputMapMode.WhenAncestorOfFocused, FarPoint.Win.Spread.OperationMode.Normal, InputMap1)
         '
         'vS1_Sheet1
         '
@@ -453,7 +453,7 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
         Me.grpCond.ResumeLayout(False)
         Me.pnlMain.ResumeLayout(False)
         Me.PanelP11.ResumeLayout(False)
-        CType(Me.cboDEPT1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.vS1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.vS1_Sheet1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -462,7 +462,7 @@ Partial Class P_PFP94211_CUSTOMER : Inherits Calvenex.B_PFP1
     Friend WithEvents vS2 As Calvenex.SpreadP1
     Friend WithEvents PanelP11 As Calvenex.PanelP1
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
-    Friend WithEvents cboDEPT1 As Calvenex.SpreadP1
+    Friend WithEvents vS1 As Calvenex.SpreadP1
     Friend WithEvents vS1_Sheet1 As FarPoint.Win.Spread.SheetView
     Friend WithEvents objDEPT2 As Calvenex.ComboSelect
     Friend WithEvents objDEPT1 As Calvenex.ComboSelect

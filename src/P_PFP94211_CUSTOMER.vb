@@ -46,7 +46,7 @@ Partial Public Class P_PFP94211_CUSTOMER
         Dim xFileName As String
 
         Call TLS_SET(tlsMain, New Boolean() {True, True, True, True, True}, New Boolean() {False, False, False, False, True}, Nothing)
-        Call grpCondHide(cboDEPT1)
+        Call grpCondHide(vS1)
         grpCond.Visible = False
         xFileName = ""
         objBSEL(0) = True
@@ -89,9 +89,9 @@ Partial Public Class P_PFP94211_CUSTOMER
         Call KEY_COUNT_DEPT1()
     End Sub
     Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
-        SET_COLUMN_NO(cboDEPT1.ActiveSheetIndex)
+        SET_COLUMN_NO(vS1.ActiveSheetIndex)
         Call HEADER_SETTING()
-        With cboDEPT1.ActiveSheet
+        With vS1.ActiveSheet
             ' This keeps row 11's formatting (dataOnly True) but empties its values, then drops
             ' everything from row 12 on. Rows 0 to 10 hold the header and are left in place.
             ' DATA_SEARCH01 relies on exactly 12 rows, with row 11 as the template.
@@ -106,14 +106,14 @@ Partial Public Class P_PFP94211_CUSTOMER
         Dim intRow As Integer = e.Row
         Dim intCol As Integer = e.Column
 
-        If sender.Equals(cboDEPT1) Then
+        If sender.Equals(vS1) Then
             If e.Button = Windows.Forms.MouseButtons.Right Then
             End If
         End If
 
     End Sub
     Private Sub vS1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim intRow As Integer = cboDEPT1.ActiveSheet.ActiveRow.Index
+        Dim intRow As Integer = vS1.ActiveSheet.ActiveRow.Index
 
         Call TLS_SET(tlsMain, Nothing, _
                                    New Boolean() {False, False, True, False, True}, Nothing)
@@ -170,7 +170,7 @@ Partial Public Class P_PFP94211_CUSTOMER
 
             ' The sheet is disabled while loading and is enabled again once rows are found, or when
             ' the search stops short or fails.
-            cboDEPT1.Enabled = False '//data값이 없을때 다시 누르면 모래시계 표시때문에 추가
+            vS1.Enabled = False '//data값이 없을때 다시 누르면 모래시계 표시때문에 추가
             ProgressBar1.Visible = True
             PanelP11.Visible = True
             Icount = 0
@@ -203,7 +203,7 @@ Partial Public Class P_PFP94211_CUSTOMER
             Else
                 ProgressBar1.Visible = False
                 PanelP11.Visible = False
-                cboDEPT1.Enabled = True
+                vS1.Enabled = True
                 Exit Function
             End If
 
@@ -218,7 +218,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                 objGCODE.Focus()
                 ProgressBar1.Visible = False
                 PanelP11.Visible = False
-                cboDEPT1.Enabled = True
+                vS1.Enabled = True
                 Exit Function
 
             End If
@@ -245,7 +245,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                         xSJGU, _
                         objRGCD.Text)
 
-            With cboDEPT1
+            With vS1
 
                 .SuspendLayout()
 
@@ -254,14 +254,14 @@ Partial Public Class P_PFP94211_CUSTOMER
                 If DS01.Tables(0).Rows.Count = 0 Then
                     ProgressBar1.Visible = False
                     PanelP11.Visible = False
-                    Call SPR_END(cboDEPT1)
+                    Call SPR_END(vS1)
                     .ResumeLayout(True)
                     DATA_SEARCH01 = False
                     Exit Function
                 End If
 
                 Dsu01 = DS01.Tables(0).Rows.Count + 1
-                cboDEPT1.Enabled = True
+                vS1.Enabled = True
 
                 ' Above 10000 rows the PRG_SET progress display is used. Dsu01 is the row count
                 ' plus one.
@@ -299,12 +299,12 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                         Call STOT_DISPLAY01(iRow, STYLE_TOTAL)
 
-                        Call setData(cboDEPT1, 0, iRow, "", "", False)
+                        Call setData(vS1, 0, iRow, "", "", False)
                         ' The buyer is written into column 1 of the style total row so that row
                         ' stays inside the buyer's merged block.
-                        Call setData(cboDEPT1, 1, iRow, BBUYER, "", False)
-                        Call setData(cboDEPT1, 2, iRow, "   STYLE TOTAL", "", False)
-                        Call setData(cboDEPT1, 4, iRow, "", "", False)
+                        Call setData(vS1, 1, iRow, BBUYER, "", False)
+                        Call setData(vS1, 2, iRow, "   STYLE TOTAL", "", False)
+                        Call setData(vS1, 4, iRow, "", "", False)
 
                         With .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, 2)
                             .HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -331,9 +331,9 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                         Call STOT_DISPLAY01(iRow, PART_TOTAL)
 
-                        Call setData(cboDEPT1, colvS1NO, iRow, "", "", False)
-                        Call setData(cboDEPT1, 1, iRow, "   BUYER TOTAL", "", False)
-                        Call setData(cboDEPT1, 4, iRow, "", "", False)
+                        Call setData(vS1, colvS1NO, iRow, "", "", False)
+                        Call setData(vS1, 1, iRow, "   BUYER TOTAL", "", False)
+                        Call setData(vS1, 4, iRow, "", "", False)
 
                         With .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, 1)
                             .HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -360,10 +360,10 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                     Icount += 1
 
-                    Call setData(cboDEPT1, colvS1BUYER, iRow, IIf(Trim(DR01("BUYER")) <> "", DR01("BUYER"), " "), "", False)
-                    Call setData(cboDEPT1, colvS1STNO, iRow, IIf(Trim(DR01("STNO")) <> "", DR01("STNO"), " "), "", False)
-                    Call setData(cboDEPT1, colvS1FNAME, iRow, IIf(Trim(DR01("FNAME")) <> "", DR01("FNAME"), " "), "", False)
-                    Call setData(cboDEPT1, colvS1CNAME, iRow, IIf(Trim(DR01("CNAME")) <> "", DR01("CNAME"), " "), "", False)
+                    Call setData(vS1, colvS1BUYER, iRow, IIf(Trim(DR01("BUYER")) <> "", DR01("BUYER"), " "), "", False)
+                    Call setData(vS1, colvS1STNO, iRow, IIf(Trim(DR01("STNO")) <> "", DR01("STNO"), " "), "", False)
+                    Call setData(vS1, colvS1FNAME, iRow, IIf(Trim(DR01("FNAME")) <> "", DR01("FNAME"), " "), "", False)
+                    Call setData(vS1, colvS1CNAME, iRow, IIf(Trim(DR01("CNAME")) <> "", DR01("CNAME"), " "), "", False)
 
                     GWGT = DR01("GWGT")
                     OPRI = DR01("OPRI")
@@ -373,24 +373,24 @@ Partial Public Class P_PFP94211_CUSTOMER
                     ' Zero values are written as empty text, so the sheet shows a blank cell
                     ' instead of 0. STOT_DISPLAY01 follows the same rule for totals.
                     If GWGT <> 0 Then
-                        Call setData(cboDEPT1, colvS1GWGT, iRow, GWGT, "", False)
+                        Call setData(vS1, colvS1GWGT, iRow, GWGT, "", False)
                     Else
-                        Call setData(cboDEPT1, colvS1GWGT, iRow, "", "", False)
+                        Call setData(vS1, colvS1GWGT, iRow, "", "", False)
                     End If
                     If OPRI <> 0 Then
-                        Call setData(cboDEPT1, colvS1OPRI, iRow, OPRI, "", False)
+                        Call setData(vS1, colvS1OPRI, iRow, OPRI, "", False)
                     Else
-                        Call setData(cboDEPT1, colvS1OPRI, iRow, "", "", False)
+                        Call setData(vS1, colvS1OPRI, iRow, "", "", False)
                     End If
                     If GAMT <> 0 Then
-                        Call setData(cboDEPT1, colvS1GAMT, iRow, GAMT, "", False)
+                        Call setData(vS1, colvS1GAMT, iRow, GAMT, "", False)
                     Else
-                        Call setData(cboDEPT1, colvS1GAMT, iRow, "", "", False)
+                        Call setData(vS1, colvS1GAMT, iRow, "", "", False)
                     End If
                     If CVAT <> 0 Then
-                        Call setData(cboDEPT1, colvS1CVAT, iRow, CVAT, "", False)
+                        Call setData(vS1, colvS1CVAT, iRow, CVAT, "", False)
                     Else
-                        Call setData(cboDEPT1, colvS1CVAT, iRow, "", "", False)
+                        Call setData(vS1, colvS1CVAT, iRow, "", "", False)
                     End If
 
                     '//엔터값 있을 경우에만 높이를 조정
@@ -400,11 +400,11 @@ Partial Public Class P_PFP94211_CUSTOMER
                             ' Past 16 characters the row takes 16 pixels for each line of 16
                             ' characters, so a 40-character name gives three lines, 48 pixels. At 16
                             ' characters or fewer the height is left unchanged.
-                            cboDEPT1.ActiveSheet.SetRowHeight(iRow, CInt(Math.Ceiling(Len(DR01("CNAME")) / 16) * 16))
+                            vS1.ActiveSheet.SetRowHeight(iRow, CInt(Math.Ceiling(Len(DR01("CNAME")) / 16) * 16))
                         End If
                     Else
                         ' Blank names get the 16-pixel height that the total rows use.
-                        Call cboDEPT1.ActiveSheet.SetRowHeight(iRow, 16)
+                        Call vS1.ActiveSheet.SetRowHeight(iRow, 16)
                     End If
 
                     '=========================================================================================================================
@@ -429,7 +429,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                     BRGCD = CStr(IIf(Trim(DR01("BUYER")) <> "", DR01("BUYER"), " ") & IIf(Trim(DR01("STNO")) <> "", DR01("STNO"), " "))
                     BBUYER = CStr(IIf(Trim(DR01("BUYER")) <> "", DR01("BUYER"), " "))
                     ' The running number counts detail rows only. Total rows get no number.
-                    Call setData(cboDEPT1, colvS1NO, iRow, Icount, "", False)
+                    Call setData(vS1, colvS1NO, iRow, Icount, "", False)
 
                     '//거래처업체의 등록 공정값 추가
                     If (DR01("RGCD") <> "" And DR01("RGCD") <> xPRE_RGCD And objRGCD.Text = "전체") Then
@@ -453,10 +453,10 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                 Call STOT_DISPLAY01(iRow, STYLE_TOTAL)
 
-                Call setData(cboDEPT1, 0, iRow, "", "", False)
-                Call setData(cboDEPT1, 1, iRow, BBUYER, "", False)
-                Call setData(cboDEPT1, 2, iRow, "   STYLE TOTAL", "", False)
-                Call setData(cboDEPT1, 4, iRow, "", "", False)
+                Call setData(vS1, 0, iRow, "", "", False)
+                Call setData(vS1, 1, iRow, BBUYER, "", False)
+                Call setData(vS1, 2, iRow, "   STYLE TOTAL", "", False)
+                Call setData(vS1, 4, iRow, "", "", False)
 
                 With .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, 2)
                     .HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -474,9 +474,9 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                 Call STOT_DISPLAY01(iRow, PART_TOTAL)
 
-                Call setData(cboDEPT1, colvS1NO, iRow, "", "", False)
-                Call setData(cboDEPT1, 1, iRow, "   BUYER TOTAL", "", False)
-                Call setData(cboDEPT1, 4, iRow, "", "", False)
+                Call setData(vS1, colvS1NO, iRow, "", "", False)
+                Call setData(vS1, 1, iRow, "   BUYER TOTAL", "", False)
+                Call setData(vS1, 4, iRow, "", "", False)
 
                 With .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, 1)
                     .HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
@@ -496,14 +496,14 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                 .Sheets(.ActiveSheetIndex).Cells(iRow, 0, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(237), CInt(206), CInt(182))
                 .ActiveSheet.SetRowHeight(iRow, 16)
-                Call setData(cboDEPT1, colvS1NO, iRow, "   TOTAL", "", False)
-                Call setData(cboDEPT1, 4, iRow, "", "", False)
+                Call setData(vS1, colvS1NO, iRow, "   TOTAL", "", False)
+                Call setData(vS1, 4, iRow, "", "", False)
                 .Sheets(.ActiveSheetIndex).AddSpanCell(iRow, 0, 1, 4)
 
                 ProgressBar1.Visible = False
                 PanelP11.Visible = False
-                cboDEPT1.Enabled = True
-                Call SPR_END(cboDEPT1)
+                vS1.Enabled = True
+                Call SPR_END(vS1)
                 .ResumeLayout(True)
 
             End With
@@ -514,8 +514,8 @@ Partial Public Class P_PFP94211_CUSTOMER
             MsgLogBox(ex)
             ProgressBar1.Visible = False
             PanelP11.Visible = False
-            cboDEPT1.Enabled = True
-            Call SPR_END(cboDEPT1)
+            vS1.Enabled = True
+            Call SPR_END(vS1)
             DATA_SEARCH01 = False
         End Try
     End Function
@@ -525,27 +525,27 @@ Partial Public Class P_PFP94211_CUSTOMER
     ''' </summary>
     Private Function STOT_DISPLAY01(ByVal j As Long, ByRef STOT As Object) As Boolean
         If STOT(0) <> 0 Then
-            Call setData(cboDEPT1, colvS1GWGT, j, STOT(0), "", False)
+            Call setData(vS1, colvS1GWGT, j, STOT(0), "", False)
         Else
-            Call setData(cboDEPT1, colvS1GWGT, j, "", "", False)
+            Call setData(vS1, colvS1GWGT, j, "", "", False)
         End If
 
         If STOT(1) <> 0 Then
-            Call setData(cboDEPT1, colvS1OPRI, j, STOT(1), "", False)
+            Call setData(vS1, colvS1OPRI, j, STOT(1), "", False)
         Else
-            Call setData(cboDEPT1, colvS1OPRI, j, "", "", False)
+            Call setData(vS1, colvS1OPRI, j, "", "", False)
         End If
 
         If STOT(2) <> 0 Then
-            Call setData(cboDEPT1, colvS1GAMT, j, STOT(2), "", False)
+            Call setData(vS1, colvS1GAMT, j, STOT(2), "", False)
         Else
-            Call setData(cboDEPT1, colvS1GAMT, j, "", "", False)
+            Call setData(vS1, colvS1GAMT, j, "", "", False)
         End If
 
         If STOT(3) <> 0 Then
-            Call setData(cboDEPT1, colvS1CVAT, j, STOT(3), "", False)
+            Call setData(vS1, colvS1CVAT, j, STOT(3), "", False)
         Else
-            Call setData(cboDEPT1, colvS1CVAT, j, "", "", False)
+            Call setData(vS1, colvS1CVAT, j, "", "", False)
         End If
     End Function
     ''' <summary>
@@ -572,17 +572,17 @@ Partial Public Class P_PFP94211_CUSTOMER
     Private Sub HEADER_SETTING()
         '//스타일 전체
 
-        With cboDEPT1
+        With vS1
 
             ' Cases 1 to 4 follow the four entries of objGUBUN.Data in order. The first two
             ' options are labelled KG, and every other index is labelled YD.
             If objGUBUN.SelectIndex = 1 Or objGUBUN.SelectIndex = 2 Then
-                Call setData(cboDEPT1, colvS1GWGT, 10, "(KG)", "", False)
+                Call setData(vS1, colvS1GWGT, 10, "(KG)", "", False)
             Else
-                Call setData(cboDEPT1, colvS1GWGT, 10, "(YD)", "", False)
+                Call setData(vS1, colvS1GWGT, 10, "(YD)", "", False)
             End If
 
-            Call setData(cboDEPT1, 0, 4, "TO : " & objGCODE.Data, "", False)
+            Call setData(vS1, 0, 4, "TO : " & objGCODE.Data, "", False)
 
             Dim cust As String = RTrim(CStr(objDEPT.cboText.SelectedItem & " " & objPART.cboText.SelectedItem & " " & objTEAM.cboText.SelectedItem))
             Dim gubun As String
@@ -599,11 +599,11 @@ Partial Public Class P_PFP94211_CUSTOMER
             End Select
 
             ' Row 8 holds the division title. Its right end, columns 8 and 9, holds the month.
-            Call setData(cboDEPT1, 0, 8, " <  " & cust & gubun & " >", "", False)
+            Call setData(vS1, 0, 8, " <  " & cust & gubun & " >", "", False)
             If objYEAR.cboText.Text <> "" Then
                 .ActiveSheet.AddSpanCell(8, 8, 1, 2)
                 .ActiveSheet.Cells(8, 8).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Right
-                Call setData(cboDEPT1, 8, 8, " <  " & objYEAR.cboText.Text & " >", "", False)
+                Call setData(vS1, 8, 8, " <  " & objYEAR.cboText.Text & " >", "", False)
             End If
 
         End With
@@ -744,8 +744,8 @@ Partial Public Class P_PFP94211_CUSTOMER
 
     End Sub
     Public Overrides Sub tlbMain_Click(ByVal btn As System.Windows.Forms.ToolStripSplitButton)
-        With cboDEPT1
-            Dim iRow As Integer = cboDEPT1.ActiveSheet.ActiveRow.Index
+        With vS1
+            Dim iRow As Integer = vS1.ActiveSheet.ActiveRow.Index
             If btn.Equals(tsbMain1) = True Then
                 Try
                 Catch ex As Exception
@@ -770,7 +770,7 @@ Partial Public Class P_PFP94211_CUSTOMER
             ' prints the active sheet with a preview.
             If btn.Equals(tsbMain5) = True Then
                 Call form_print_setting_VS1()
-                cboDEPT1.PrintSheet(cboDEPT1.ActiveSheetIndex)
+                vS1.PrintSheet(vS1.ActiveSheetIndex)
             End If
         End With
     End Sub
@@ -784,7 +784,7 @@ Partial Public Class P_PFP94211_CUSTOMER
         Dim sFile As String = filename
 
         Try
-            Dim result As Boolean = cboDEPT1.Open(sFile)
+            Dim result As Boolean = vS1.Open(sFile)
 
         Catch ex As Exception
             Call MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "").ToString()
@@ -866,7 +866,7 @@ Partial Public Class P_PFP94211_CUSTOMER
 
             End With
 
-            cboDEPT1.Sheets(cboDEPT1.ActiveSheetIndex).PrintInfo = pi
+            vS1.Sheets(vS1.ActiveSheetIndex).PrintInfo = pi
 
 
         Catch ex As Exception
@@ -928,7 +928,7 @@ Partial Public Class P_PFP94211_CUSTOMER
             Call KEY_COUNT_DEPT2()
         End If
     End Sub
-    Private Sub cboDEPT1_ActiveSheetChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDEPT1.ActiveSheetChanged
+    Private Sub vS1_ActiveSheetChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vS1.ActiveSheetChanged
     End Sub
     ''' <summary>
     ''' Choosing a process code reruns the whole search, because objRGCD.Text is passed to the
@@ -936,9 +936,9 @@ Partial Public Class P_PFP94211_CUSTOMER
     ''' first.
     ''' </summary>
     Private Sub objRGCD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles objRGCD.SelectedIndexChanged
-        SET_COLUMN_NO(cboDEPT1.ActiveSheetIndex)
+        SET_COLUMN_NO(vS1.ActiveSheetIndex)
         Call HEADER_SETTING()
-        With cboDEPT1.ActiveSheet
+        With vS1.ActiveSheet
             .ClearRange(11, 0, 1, .ColumnCount, True)
             .ClearRange(12, 0, .RowCount, .ColumnCount, False)
             .RowCount = 12

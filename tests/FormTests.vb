@@ -13,7 +13,7 @@ Public Class FormTests
             Ui.Run(Sub() note.btnSearch.PerformClick())
             Assert.Equal({"업체 선택 후 다시 검색 하시기 바랍니다. "}, Ui.Messages)
             ' The search stopped for want of a customer, here and at the form's load, leaves the sheet in use.
-            Assert.Equal({True, False}, {note.cboDEPT1.Enabled, note.PanelP11.Visible})
+            Assert.Equal({True, False}, {note.vS1.Enabled, note.PanelP11.Visible})
 
             Ui.Picks.Enqueue("한빛섬유")
             Ui.Run(Sub() note.objGCODE.btnTitle.PerformClick())
@@ -22,11 +22,11 @@ Public Class FormTests
                        note.objYEAR.cboText.Text = "2026-11"
                        note.btnSearch.PerformClick()
                    End Sub)
-            Dim sheet As SheetView = note.cboDEPT1.ActiveSheet
+            Dim sheet As SheetView = note.vS1.ActiveSheet
             Assert.Equal("TO : 한빛섬유", sheet.Cells(4, 0).Text)
             Assert.Equal(" <  2026-11 >", sheet.Cells(8, 8).Text)
             Assert.Equal("(KG)", sheet.Cells(10, 5).Text)
-            Assert.Equal("1|NORTH LINE|ST-1001|CVC 30S 싱글|NAVY|18|3111.11|56000|5600|", Ui.Rows(note.cboDEPT1, 11)(0))
+            Assert.Equal("1|NORTH LINE|ST-1001|CVC 30S 싱글|NAVY|18|3111.11|56000|5600|", Ui.Rows(note.vS1, 11)(0))
             Assert.Equal({"   STYLE TOTAL", "18", "", "56000", "5600"}, {sheet.Cells(12, 2).Text, sheet.Cells(12, 5).Text, sheet.Cells(12, 6).Text, sheet.Cells(12, 7).Text, sheet.Cells(12, 8).Text})
             Assert.Equal("   BUYER TOTAL", sheet.Cells(13, 1).Text)
             Assert.Equal({"   TOTAL", "56000"}, {sheet.Cells(14, 0).Text, sheet.Cells(14, 7).Text})
@@ -48,16 +48,16 @@ Public Class FormTests
                        report.objDATE.EDATE = #12/31/2026#
                        report.btnSearch.PerformClick()
                    End Sub)
-            Assert.Equal({"20261105|ST-1001|52|23.4|83200", "20261105|소 계|52|23.4|83200"}, Ui.Rows(report.cboDEPT1, 3).Take(2))
-            Assert.Equal("합 계||320|144|512000", Ui.Rows(report.cboDEPT1, 3).Last())
+            Assert.Equal({"20261105|ST-1001|52|23.4|83200", "20261105|소 계|52|23.4|83200"}, Ui.Rows(report.vS1, 3).Take(2))
+            Assert.Equal("합 계||320|144|512000", Ui.Rows(report.vS1, 3).Last())
 
             Ui.Run(Sub()
-                       report.cboDEPT1.ActiveSheetIndex = 5
+                       report.vS1.ActiveSheetIndex = 5
                        Assert.True(report.objSEBUCHK.objCheck(0).Enabled)
                        Assert.False(report.objSEBUCHK.objCheck(0).Checked)
                        report.btnSearch.PerformClick()
                    End Sub)
-            Assert.Equal({"대성물산||178|80.2|284800", "한빛섬유||142|63.8|227200", "합 계||320|144|512000"}, Ui.Rows(report.cboDEPT1, 3))
+            Assert.Equal({"대성물산||178|80.2|284800", "한빛섬유||142|63.8|227200", "합 계||320|144|512000"}, Ui.Rows(report.vS1, 3))
         Finally
             Ui.Run(Sub() report.Close())
         End Try
@@ -84,7 +84,7 @@ Public Class FormTests
                        report.btnSearch.PerformClick()
                    End Sub)
             ' 영업2팀 has only the 3 December rows, one in each process group.
-            Assert.Equal({"20261203|ST-1001|90|40.4|144000", "20261203|소 계|90|40.4|144000", "합 계||90|40.4|144000"}, Ui.Rows(report.cboDEPT1, 3))
+            Assert.Equal({"20261203|ST-1001|90|40.4|144000", "20261203|소 계|90|40.4|144000", "합 계||90|40.4|144000"}, Ui.Rows(report.vS1, 3))
         Finally
             Ui.Run(Sub() report.Close())
         End Try
