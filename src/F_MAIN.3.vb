@@ -272,11 +272,7 @@ Partial Public Class F_MAIN
         Call FRM_SHOW(Me, frmActive, "영업팀별 월 오더 수주 일보", False)
     End Sub
 
-    ''' <summary>
-    ''' The handler name does not match the item it handles, 업체별일별ToolStripMenuItem. Search by the
-    ''' Handles clause, not by the method name.
-    ''' </summary>
-    Private Sub 일별ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 업체별일별ToolStripMenuItem.Click
+    Private Sub 업체별일별ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 업체별일별ToolStripMenuItem.Click
         frmActive = New P_PFP91001_CUSTOMER_6
         Call FRM_SHOW(Me, frmActive, "업체별 일 생지 입고 일보", False)
     End Sub

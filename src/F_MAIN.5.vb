@@ -150,7 +150,7 @@ Partial Public Class F_MAIN
         FRM_SHOW(Me, oFrom, "PSD 레포트", True)
     End Sub
 
-    Private Sub TENTER1_PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TENTER1PToolStripMenuItem.Click
+    Private Sub TENTER1PToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TENTER1PToolStripMenuItem.Click
         Pub.GJCODE = "TENTER1-P"
         Dim oFrom As Form = Nothing
         oFrom = New P_RPT_REPORT_GONG
@@ -295,7 +295,7 @@ Partial Public Class F_MAIN
     End Sub
 
     '공정커버지
-    Private Sub 편직커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 편직커버지ToolStripMenuItem.Click
+    Private Sub 편직커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 편직커버지ToolStripMenuItem.Click
         ' Every cover sheet opens P_PROCESS_MID_COVER, and these handlers leave Pub.GJCODE as it
         ' stands, so it still holds whatever the last report click set. From here, the title
         ' string is the only value that differs per process.
@@ -304,31 +304,31 @@ Partial Public Class F_MAIN
         FRM_SHOW(Me, oFrom, "KNITTING_MID_COVER_KNITTING", True)
     End Sub
 
-    Private Sub 염색커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 염색커버지ToolStripMenuItem.Click
+    Private Sub 염색커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 염색커버지ToolStripMenuItem.Click
         Dim oFrom As Form = Nothing
         oFrom = New P_PROCESS_MID_COVER()
         FRM_SHOW(Me, oFrom, "DYEING_MID_COVER_DYEING", True)
     End Sub
 
-    Private Sub 나염커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 나염커버지ToolStripMenuItem.Click
+    Private Sub 나염커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 나염커버지ToolStripMenuItem.Click
         Dim oFrom As Form = Nothing
         oFrom = New P_PROCESS_MID_COVER()
         FRM_SHOW(Me, oFrom, "PRINT_MID_COVER_PRINT", True)
     End Sub
 
-    Private Sub 기모커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 기모커버지ToolStripMenuItem.Click
+    Private Sub 기모커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 기모커버지ToolStripMenuItem.Click
         Dim oFrom As Form = Nothing
         oFrom = New P_PROCESS_MID_COVER()
         FRM_SHOW(Me, oFrom, "BRUSH_MID_COVER_BRUSH", True)
     End Sub
 
-    Private Sub 선적커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 선적커버지ToolStripMenuItem.Click
+    Private Sub 선적커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 선적커버지ToolStripMenuItem.Click
         Dim oFrom As Form = Nothing
         oFrom = New P_PROCESS_MID_COVER()
         FRM_SHOW(Me, oFrom, "SHIP_MID_COVER_SHIP", True)
     End Sub
 
-    Private Sub 전체커버지ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 전체커버지ToolStripMenuItem.Click
+    Private Sub 전체커버지ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 전체커버지ToolStripMenuItem.Click
         Dim oFrom As Form = Nothing
         oFrom = New P_PROCESS_MID_COVER()
         ' Unlike the other cover titles, this one does not repeat a process name at both ends.
