@@ -84,7 +84,7 @@ Partial Public Class P_PFP90007_CUSTOMER_6
 
       If M_L_VAR.DS01.Tables(0).Rows.Count = 0 Then
         Call SPR_END(vS1)
-        Call MsgBoxEx("[조건]을 만족하는 [자료]가 없습니다.", 0, Nothing, Nothing, Nothing, "", "", "")
+        Call MsgBoxEx("[조건]을 만족하는 [자료]가 없습니다.", MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
         Return False
       End If
 

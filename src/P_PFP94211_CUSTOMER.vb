@@ -314,7 +314,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                         ' This spans columns 2 and 3, so the label also covers column 3, which is
                         ' never filled on this row.
                         .Sheets(.ActiveSheetIndex).AddSpanCell(iRow, 2, 1, 2)
-                        .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(254), CInt(248), CInt(209))
+                        .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, .ActiveSheet.ColumnCount - 1).BackColor = cRPTETOT1
                         .ActiveSheet.SetRowHeight(iRow, 16)
                         iRow = iRow + 1
                         ' Style totals restart after each style total row. Buyer totals restart
@@ -343,7 +343,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                         ' This spans columns 1 to 3. The grand total at the bottom spans 0 to 3
                         ' the same way.
                         .Sheets(.ActiveSheetIndex).AddSpanCell(iRow, 1, 1, 3)
-                        .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(239), CInt(227), CInt(218))
+                        .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, .ActiveSheet.ColumnCount - 1).BackColor = cRPTETOT3
                         .ActiveSheet.SetRowHeight(iRow, 16)
                         iRow = iRow + 1
                         PART_TOTAL = New Double(3) {0, 0, 0, 0}
@@ -464,7 +464,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                 End With
                 .Sheets(.ActiveSheetIndex).AddSpanCell(iRow, 2, 1, 2)
 
-                .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(254), CInt(248), CInt(209))
+                .Sheets(.ActiveSheetIndex).Cells(iRow, 2, iRow, .ActiveSheet.ColumnCount - 1).BackColor = cRPTETOT1
 
                 .ActiveSheet.SetRowHeight(iRow, 16)
                 iRow = iRow + 1
@@ -485,7 +485,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                 .Sheets(.ActiveSheetIndex).AddSpanCell(iRow, 1, 1, 3)
 
                 .ActiveSheet.SetRowHeight(iRow, 16)
-                .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(239), CInt(227), CInt(218))
+                .Sheets(.ActiveSheetIndex).Cells(iRow, 1, iRow, .ActiveSheet.ColumnCount - 1).BackColor = cRPTETOT3
 
                 iRow = iRow + 1
 
@@ -494,7 +494,7 @@ Partial Public Class P_PFP94211_CUSTOMER
 
                 Call STOT_DISPLAY01(iRow, G_TOTAL)
 
-                .Sheets(.ActiveSheetIndex).Cells(iRow, 0, iRow, .ActiveSheet.ColumnCount - 1).BackColor = Color.FromArgb(CInt(237), CInt(206), CInt(182))
+                .Sheets(.ActiveSheetIndex).Cells(iRow, 0, iRow, .ActiveSheet.ColumnCount - 1).BackColor = cRPTETOT2
                 .ActiveSheet.SetRowHeight(iRow, 16)
                 Call setData(vS1, colvS1NO, iRow, "   TOTAL", "", False)
                 Call setData(vS1, 4, iRow, "", "", False)

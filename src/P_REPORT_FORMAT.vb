@@ -287,7 +287,7 @@ Public Class P_REPORT_FORMAT
                 Me.ProgressBar1.Visible = False
                 Me.PanelP11.Visible = False
                 Call M_SPREAD.SPR_END(Me.vS1)
-                Call M_CTR.MsgBoxEx("[조건]을 만족하는 [자료]가 없습니다.", 0, Nothing, Nothing, Nothing, "", "", "")
+                Call M_CTR.MsgBoxEx("[조건]을 만족하는 [자료]가 없습니다.", MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
 
                 ' The titles are reset before the header is redrawn, so no client, vendor or order
                 ' from an earlier result is left showing.
@@ -548,7 +548,7 @@ Public Class P_REPORT_FORMAT
 
             '//상수를 체크한다.
             If Me.objSTYLE.Data = "" Then
-                Call M_CTR.MsgBoxEx("[S/#]를 [선택]하여 주십시오.", 0, Nothing, Nothing, Nothing, "", "", "")
+                Call M_CTR.MsgBoxEx("[S/#]를 [선택]하여 주십시오.", MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
                 Return False
             End If
             If T_STYLE.CHECK_STYLE(Me.objSTYLE.Data.ToString, "", "") = False Then
@@ -723,7 +723,7 @@ Public Class P_REPORT_FORMAT
             Dim R As Boolean = vS1.Open(reFILE)
 
         Catch ex As Exception
-            M_CTR.MsgBoxEx(ex.Message, 0, Nothing, Nothing, Nothing, "", "", "").ToString()
+            M_CTR.MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "").ToString()
         End Try
 
     End Sub
@@ -766,7 +766,7 @@ Public Class P_REPORT_FORMAT
                 .UseMax = True 'PageSize.Width를 이용하여 크기를 조정합니다.
                 .UseSmartPrint = True '출력시 용지에 맞게 늘려주거나 줄여주거나 설정을 바탕으로 출력의 향상을 돕는 용도(UseSmartPring사용시 ZoomFactor는 자동으로 설정)
                 .Opacity = 255
-                .PrintNotes = False
+                .PrintNotes = FarPoint.Win.Spread.PrintNotes.None
                 .PrintShapes = True '모양/그리기
                 .RepeatColStart = -1 '출력시 칼럼0번째 고정
                 .RepeatColEnd = -1 '출력시 고정된 칼럼 끝번호
