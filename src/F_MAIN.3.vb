@@ -124,8 +124,6 @@ Partial Public Class F_MAIN
     ''' False. Every other key returns True without opening anything.
     ''' </summary>
     Public Function FormCall(ByVal Index As String, ByVal Name As String) As Boolean
-        Dim T_Form As Form = Nothing
-
         Select Case UCase(Index)
             Case "EXIT"
                 APP_EXIT(False)

@@ -137,16 +137,11 @@ Partial Public Class P_PFP90007_CUSTOMER_6
   End Sub
   Private Sub OpenSpreadFile(ByVal filename As String)
 
-    Dim strFilename As String
-    Dim bRetval As Boolean
-
-    strFilename = filename
-
     Try
-      ' Open errors are shown to the user, and the return value is not acted on.
-      bRetval = vS1.Open(strFilename)
+      ' Open errors are shown to the user.
+      vS1.Open(filename)
     Catch ex As Exception
-      MsgBoxEx(ex.Message).ToString()
+      MsgBoxEx(ex.Message)
     End Try
 
   End Sub
@@ -202,10 +197,9 @@ Partial Public Class P_PFP90007_CUSTOMER_6
         .PrintToPdf = False
         .PdfWriteMode = FarPoint.Win.Spread.PdfWriteMode.[New]
         .PdfWriteTo = FarPoint.Win.Spread.PdfWriteTo.File
-        ' These values come from D_REPORT as loaded by SEARCH_REPORT above. A non-numeric margin
-        ' throws, which skips the assignment at the end.
-        .Margin.Top = Convert.ToInt32(D_REPORT.MARGIN_TOP)
-        .Margin.Bottom = Convert.ToInt32(D_REPORT.MARGIN_BOTTON)
+        ' These values come from D_REPORT as loaded by SEARCH_REPORT above.
+        .Margin.Top = D_REPORT.MARGIN_TOP
+        .Margin.Bottom = D_REPORT.MARGIN_BOTTON
         .RepeatRowEnd = D_REPORT.REPEATROWEND
         .Orientation = D_REPORT.ORIENTATION
         .Centering = D_REPORT.CENTERING

@@ -103,9 +103,6 @@ Partial Public Class P_PFP94211_CUSTOMER
     End Sub
     Private Sub vS1_CellClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs)
 
-        Dim intRow As Integer = e.Row
-        Dim intCol As Integer = e.Column
-
         If sender.Equals(vS1) Then
             If e.Button = Windows.Forms.MouseButtons.Right Then
             End If
@@ -781,13 +778,12 @@ Partial Public Class P_PFP94211_CUSTOMER
     ''' as a message, not thrown.
     ''' </summary>
     Private Sub OpenSpreadFile(filename As String)
-        Dim sFile As String = filename
 
         Try
-            Dim result As Boolean = vS1.Open(sFile)
+            vS1.Open(filename)
 
         Catch ex As Exception
-            Call MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "").ToString()
+            Call MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
         End Try
 
     End Sub
@@ -858,7 +854,7 @@ Partial Public Class P_PFP94211_CUSTOMER
                 .Margin.Top = D_REPORT.MARGIN_TOP
                 .Margin.Bottom = D_REPORT.MARGIN_BOTTON
                 .RepeatRowEnd = D_REPORT.REPEATROWEND  '//프린트 반복 행 설정 종
-                .Orientation = CInt(D_REPORT.ORIENTATION)
+                .Orientation = D_REPORT.ORIENTATION
                 .Centering = D_REPORT.CENTERING
 
                 ' This overrides the False set above, so the print dialog is shown.

@@ -167,10 +167,6 @@ Public Class P_REPORT_FORMAT
 
 #Region "VS1 CLICK"
     Private Sub vS1_CellClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs)
-        Dim i1 As Integer
-        Dim i2 As Integer
-        i1 = e.Row
-        i2 = e.Column
         If sender.Equals(vS1) = True Then       'VS1이면
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
@@ -212,7 +208,7 @@ Public Class P_REPORT_FORMAT
 
         Try
 
-            Dim mROW, mROW_T, i As Integer 'SPREAD ROW     
+            Dim mROW, i As Integer 'SPREAD ROW     
             Dim DR01 As DataRow
             Dim S_ROW As Integer = Me.pROW
             Dim xSPRW As String = "0"
@@ -221,7 +217,7 @@ Public Class P_REPORT_FORMAT
             Dim xPROCEDURE_NAME As String = ""
             Dim CI As Integer
 
-            DR01 = Nothing : mROW = 0 : mROW_T = 0
+            DR01 = Nothing : mROW = 0
             mROW = S_ROW
             Me.vS1.Enabled = False
             Me.ProgressBar1.Visible = True
@@ -551,7 +547,7 @@ Public Class P_REPORT_FORMAT
                 Call M_CTR.MsgBoxEx("[S/#]를 [선택]하여 주십시오.", MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
                 Return False
             End If
-            If T_STYLE.CHECK_STYLE(Me.objSTYLE.Data.ToString, "", "") = False Then
+            If T_STYLE.CHECK_STYLE(Me.objSTYLE.Data, "", "") = False Then
                 MsgBox("스타일 번호를 확인해 주세요.")
                 Return False
             End If
@@ -717,13 +713,11 @@ Public Class P_REPORT_FORMAT
     ''' </summary>
     Private Sub OpenSpreadFile(ByVal filename As String)
 
-        Dim reFILE As String = filename
-
         Try
-            Dim R As Boolean = vS1.Open(reFILE)
+            vS1.Open(filename)
 
         Catch ex As Exception
-            M_CTR.MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "").ToString()
+            M_CTR.MsgBoxEx(ex.Message, MsgBoxStyle.OkOnly, Nothing, Nothing, Nothing, "", "", "")
         End Try
 
     End Sub
