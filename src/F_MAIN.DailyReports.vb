@@ -2,8 +2,8 @@ Partial Public Class F_MAIN
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The menu items that had no handler, in menu order, each written like its neighbours: a new
-    ''' report form in frmActive, shown by M_L_CTRL.FRM_SHOW with its caption and False.
+    ''' The daily report (일보) items, in menu order: each opens a new report form in frmActive, shown
+    ''' by M_L_CTRL.FRM_SHOW with its caption and False.
     ''' </summary>
     Private Sub 영업팀별월별ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 영업팀별월별ToolStripMenuItem2.Click
 
