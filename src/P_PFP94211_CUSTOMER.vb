@@ -75,7 +75,7 @@ Partial Public Class P_PFP94211_CUSTOMER
         Call HEADER_SETTING()
     End Sub
     Private Sub DATA_INIT()
-        Dim i As Integer, j As Integer, k As Integer
+        Dim j As Integer, k As Integer
         ' This lists every month from 2013-01 through December of the server year, so months after
         ' the current one are offered too. SQLServer_Date is read with the year in characters 1 to
         ' 4 and the month in 5 to 6.
